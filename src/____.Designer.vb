@@ -1,0 +1,57 @@
+Partial Class 売上出庫伝票
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents メール署名TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 納品先名TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 消費税額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 売上価額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 入金金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 仕切価額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 売上値引額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 仕入備考TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 件数2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 取引先摘要参照TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 売上担当者名TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 取引先名TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 件数TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 最終データTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 入金予定日TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 売上日付TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 受注日付TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 保存Button As System.Windows.Forms.Button
+    Friend WithEvents Q売上出庫明細抽出DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents 伝票番号DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 売上日付DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 出庫商品コードDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 商品名DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 分類コードDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 分類名DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 標準価格DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 売上掛け率DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 販売価格DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 出庫数量DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 出庫チェックDataGridViewCheckBoxColumn As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents 売上合計DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 期末残高DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 明細番号DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 出庫数量ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 商品抽出ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 掛け率ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents クリアButton2 As System.Windows.Forms.Button
+    Friend WithEvents 変更Button2 As System.Windows.Forms.Button
+    Friend WithEvents 削除Button2 As System.Windows.Forms.Button
+    Friend WithEvents 新規登録Button2 As System.Windows.Forms.Button
+    Friend WithEvents 開くButton As System.Windows.Forms.Button
+    Friend WithEvents 入力Button As System.Windows.Forms.Button
+    Friend WithEvents メール送信Button As System.Windows.Forms.Button
+    Friend WithEvents 伝票番号ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 納品先コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 売上形態ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 売上消費税率ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 売上担当者コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 取引先コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents タブインデックス As System.Windows.Forms.TabControl
+    Friend WithEvents MonthCalendar3 As System.Windows.Forms.MonthCalendar
+    Friend WithEvents メニューButton As System.Windows.Forms.Button
+    Friend WithEvents 最初へButton As System.Windows.Forms.Button
+End Class

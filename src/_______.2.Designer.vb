@@ -1,0 +1,63 @@
+Partial Class 取引先マスター
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents 入力日TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents QSITENBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents T会社情報BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents T会社情報TableAdapter As VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.T会社情報TableAdapter
+    Friend WithEvents 一覧表Button As System.Windows.Forms.Button
+    Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+    Friend WithEvents Q取引先コード既使用BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Q取引先コード既使用TableAdapter As VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.Q取引先コード既使用TableAdapter
+    Friend WithEvents インポートButton As System.Windows.Forms.Button
+    Friend WithEvents 一括削除Button As System.Windows.Forms.Button
+    Friend WithEvents 銀行コードDataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 銀行名DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 銀行名カナDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 支店コードDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 支店名DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 銀行コードDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 銀行名DataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents 銀行コード_支店コード As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents 取引先TabPage As System.Windows.Forms.TabPage
+    Friend WithEvents 今回入金日TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 次月繰越TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 今回入金額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 調整額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 今回売掛額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 消費税TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 今回売上額TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 前回締日残高TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 今回締日最終TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 今回締日最初TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 前回締日TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 入金日ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 締日ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 担当者名TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 担当者コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 敬称ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 支店名代入用TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 支店名TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MAPButton As System.Windows.Forms.Button
+    Friend WithEvents URLButton As System.Windows.Forms.Button
+    Friend WithEvents 摘要TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents メール送信Button As System.Windows.Forms.Button
+    Friend WithEvents 銀行名TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 支店コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 銀行コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents GoogleButton As System.Windows.Forms.Button
+    Friend WithEvents 預金種別ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 取引先コードComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents 取引先コード件数TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents 商品コード件数TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 最終コードTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 取引先名TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents フリガナTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 郵便番号TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents 住所１TextBox As System.Windows.Forms.TextBox
+
+End Class

@@ -1,0 +1,552 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class 仕入割戻明細累積
+    Inherits System.Windows.Forms.Form
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(仕入割戻明細累積))
+        Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Me.__VisualBasic汎用売上帳_SQLDataSet = New VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSet()
+        Me.Q仕入割戻明細累積BindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Q仕入割戻明細累積TableAdapter = New VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.Q仕入割戻明細累積TableAdapter()
+        Me.TableAdapterManager = New VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.TableAdapterManager()
+        Me.Q仕入割戻明細累積BindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
+        Me.BindingNavigatorDeleteItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveFirstItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMovePreviousItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorPositionItem = New System.Windows.Forms.ToolStripTextBox()
+        Me.BindingNavigatorSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.BindingNavigatorMoveNextItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorMoveLastItem = New System.Windows.Forms.ToolStripButton()
+        Me.BindingNavigatorSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.Q仕入割戻明細累積BindingNavigatorSaveItem = New System.Windows.Forms.ToolStripButton()
+        Me.Q仕入割戻明細累積DataGridView = New System.Windows.Forms.DataGridView()
+        Me.伝票番号DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.発注日付DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.仕入日付DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.仕入先コードDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.取引先名DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.仕入担当者コードDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.担当者名DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.仕入割戻額DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.印刷Button = New System.Windows.Forms.Button()
+        Me.戻るButton = New System.Windows.Forms.Button()
+        Me.抽出Button = New System.Windows.Forms.Button()
+        Me.抽出解除Button = New System.Windows.Forms.Button()
+        Me.開くButton = New System.Windows.Forms.Button()
+        Me.メニューButton = New System.Windows.Forms.Button()
+        Me.当期Button = New System.Windows.Forms.Button()
+        Me.仕入割戻額計TextBox = New System.Windows.Forms.TextBox()
+        Me.抽出ComboBox2 = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.抽出ComboBox = New System.Windows.Forms.ComboBox()
+        Me.キャプションLabel = New System.Windows.Forms.Label()
+        Me.件数TextBox = New System.Windows.Forms.TextBox()
+        Me.件数Label = New System.Windows.Forms.Label()
+        Me.HelpProvider1 = New System.Windows.Forms.HelpProvider()
+        CType(Me.__VisualBasic汎用売上帳_SQLDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Q仕入割戻明細累積BindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Q仕入割戻明細累積BindingNavigator, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.Q仕入割戻明細累積BindingNavigator.SuspendLayout()
+        CType(Me.Q仕入割戻明細累積DataGridView, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        '__VisualBasic汎用売上帳_SQLDataSet
+        '
+        Me.__VisualBasic汎用売上帳_SQLDataSet.DataSetName = "__VisualBasic汎用売上帳_SQLDataSet"
+        Me.__VisualBasic汎用売上帳_SQLDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'Q仕入割戻明細累積BindingSource
+        '
+        Me.Q仕入割戻明細累積BindingSource.DataMember = "Q仕入割戻明細累積"
+        Me.Q仕入割戻明細累積BindingSource.DataSource = Me.__VisualBasic汎用売上帳_SQLDataSet
+        '
+        'Q仕入割戻明細累積TableAdapter
+        '
+        Me.Q仕入割戻明細累積TableAdapter.ClearBeforeFill = True
+        '
+        'TableAdapterManager
+        '
+        Me.TableAdapterManager.BackupDataSetBeforeUpdate = False
+        Me.TableAdapterManager.Connection = Nothing
+        Me.TableAdapterManager.GINKOUTableAdapter = Nothing
+        Me.TableAdapterManager.SITENTableAdapter = Nothing
+        Me.TableAdapterManager.Tテーブル名TableAdapter = Nothing
+        Me.TableAdapterManager.T会社情報TableAdapter = Nothing
+        Me.TableAdapterManager.T入庫出庫伝票データTableAdapter = Nothing
+        Me.TableAdapterManager.T入庫出庫明細データTableAdapter = Nothing
+        Me.TableAdapterManager.T分類マスターTableAdapter = Nothing
+        Me.TableAdapterManager.T取引先マスターTableAdapter = Nothing
+        Me.TableAdapterManager.T口座種別TableAdapter = Nothing
+        Me.TableAdapterManager.T商品マスターTableAdapter = Nothing
+        Me.TableAdapterManager.T抽出TableAdapter = Nothing
+        Me.TableAdapterManager.T担当者マスターTableAdapter = Nothing
+        Me.TableAdapterManager.T掛け率マスターTableAdapter = Nothing
+        Me.TableAdapterManager.T消費税率マスターTableAdapter = Nothing
+        Me.TableAdapterManager.T通信文TableAdapter = Nothing
+        Me.TableAdapterManager.T部署マスターTableAdapter = Nothing
+        Me.TableAdapterManager.UpdateOrder = VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.TableAdapterManager.UpdateOrderOption.InsertUpdateDelete
+        '
+        'Q仕入割戻明細累積BindingNavigator
+        '
+        Me.Q仕入割戻明細累積BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
+        Me.Q仕入割戻明細累積BindingNavigator.BindingSource = Me.Q仕入割戻明細累積BindingSource
+        Me.Q仕入割戻明細累積BindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.Q仕入割戻明細累積BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.Q仕入割戻明細累積BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.Q仕入割戻明細累積BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)
+        Me.Q仕入割戻明細累積BindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.Q仕入割戻明細累積BindingNavigatorSaveItem})
+        Me.Q仕入割戻明細累積BindingNavigator.Location = New System.Drawing.Point(0, 826)
+        Me.Q仕入割戻明細累積BindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem
+        Me.Q仕入割戻明細累積BindingNavigator.MoveLastItem = Me.BindingNavigatorMoveLastItem
+        Me.Q仕入割戻明細累積BindingNavigator.MoveNextItem = Me.BindingNavigatorMoveNextItem
+        Me.Q仕入割戻明細累積BindingNavigator.MovePreviousItem = Me.BindingNavigatorMovePreviousItem
+        Me.Q仕入割戻明細累積BindingNavigator.Name = "Q仕入割戻明細累積BindingNavigator"
+        Me.Q仕入割戻明細累積BindingNavigator.PositionItem = Me.BindingNavigatorPositionItem
+        Me.Q仕入割戻明細累積BindingNavigator.Size = New System.Drawing.Size(1282, 27)
+        Me.Q仕入割戻明細累積BindingNavigator.TabIndex = 0
+        Me.Q仕入割戻明細累積BindingNavigator.Text = "BindingNavigator1"
+        '
+        'BindingNavigatorAddNewItem
+        '
+        Me.BindingNavigatorAddNewItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorAddNewItem.Image = CType(resources.GetObject("BindingNavigatorAddNewItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorAddNewItem.Name = "BindingNavigatorAddNewItem"
+        Me.BindingNavigatorAddNewItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorAddNewItem.Size = New System.Drawing.Size(29, 24)
+        Me.BindingNavigatorAddNewItem.Text = "新規追加"
+        Me.BindingNavigatorAddNewItem.Visible = False
+        '
+        'BindingNavigatorCountItem
+        '
+        Me.BindingNavigatorCountItem.Name = "BindingNavigatorCountItem"
+        Me.BindingNavigatorCountItem.Size = New System.Drawing.Size(37, 24)
+        Me.BindingNavigatorCountItem.Text = "/ {0}"
+        Me.BindingNavigatorCountItem.ToolTipText = "項目の総数"
+        '
+        'BindingNavigatorDeleteItem
+        '
+        Me.BindingNavigatorDeleteItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorDeleteItem.Image = CType(resources.GetObject("BindingNavigatorDeleteItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorDeleteItem.Name = "BindingNavigatorDeleteItem"
+        Me.BindingNavigatorDeleteItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorDeleteItem.Size = New System.Drawing.Size(29, 24)
+        Me.BindingNavigatorDeleteItem.Text = "削除"
+        Me.BindingNavigatorDeleteItem.Visible = False
+        '
+        'BindingNavigatorMoveFirstItem
+        '
+        Me.BindingNavigatorMoveFirstItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveFirstItem.Image = CType(resources.GetObject("BindingNavigatorMoveFirstItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveFirstItem.Name = "BindingNavigatorMoveFirstItem"
+        Me.BindingNavigatorMoveFirstItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveFirstItem.Size = New System.Drawing.Size(29, 24)
+        Me.BindingNavigatorMoveFirstItem.Text = "最初に移動"
+        '
+        'BindingNavigatorMovePreviousItem
+        '
+        Me.BindingNavigatorMovePreviousItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMovePreviousItem.Image = CType(resources.GetObject("BindingNavigatorMovePreviousItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMovePreviousItem.Name = "BindingNavigatorMovePreviousItem"
+        Me.BindingNavigatorMovePreviousItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMovePreviousItem.Size = New System.Drawing.Size(29, 24)
+        Me.BindingNavigatorMovePreviousItem.Text = "前に戻る"
+        '
+        'BindingNavigatorSeparator
+        '
+        Me.BindingNavigatorSeparator.Name = "BindingNavigatorSeparator"
+        Me.BindingNavigatorSeparator.Size = New System.Drawing.Size(6, 27)
+        '
+        'BindingNavigatorPositionItem
+        '
+        Me.BindingNavigatorPositionItem.AccessibleName = "位置"
+        Me.BindingNavigatorPositionItem.AutoSize = False
+        Me.BindingNavigatorPositionItem.Font = New System.Drawing.Font("Yu Gothic UI", 9.0!)
+        Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
+        Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 27)
+        Me.BindingNavigatorPositionItem.Text = "0"
+        Me.BindingNavigatorPositionItem.ToolTipText = "現在の場所"
+        '
+        'BindingNavigatorSeparator1
+        '
+        Me.BindingNavigatorSeparator1.Name = "BindingNavigatorSeparator1"
+        Me.BindingNavigatorSeparator1.Size = New System.Drawing.Size(6, 27)
+        '
+        'BindingNavigatorMoveNextItem
+        '
+        Me.BindingNavigatorMoveNextItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveNextItem.Image = CType(resources.GetObject("BindingNavigatorMoveNextItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveNextItem.Name = "BindingNavigatorMoveNextItem"
+        Me.BindingNavigatorMoveNextItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveNextItem.Size = New System.Drawing.Size(29, 24)
+        Me.BindingNavigatorMoveNextItem.Text = "次に移動"
+        '
+        'BindingNavigatorMoveLastItem
+        '
+        Me.BindingNavigatorMoveLastItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.BindingNavigatorMoveLastItem.Image = CType(resources.GetObject("BindingNavigatorMoveLastItem.Image"), System.Drawing.Image)
+        Me.BindingNavigatorMoveLastItem.Name = "BindingNavigatorMoveLastItem"
+        Me.BindingNavigatorMoveLastItem.RightToLeftAutoMirrorImage = True
+        Me.BindingNavigatorMoveLastItem.Size = New System.Drawing.Size(29, 24)
+        Me.BindingNavigatorMoveLastItem.Text = "最後に移動"
+        '
+        'BindingNavigatorSeparator2
+        '
+        Me.BindingNavigatorSeparator2.Name = "BindingNavigatorSeparator2"
+        Me.BindingNavigatorSeparator2.Size = New System.Drawing.Size(6, 27)
+        '
+        'Q仕入割戻明細累積BindingNavigatorSaveItem
+        '
+        Me.Q仕入割戻明細累積BindingNavigatorSaveItem.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.Q仕入割戻明細累積BindingNavigatorSaveItem.Enabled = False
+        Me.Q仕入割戻明細累積BindingNavigatorSaveItem.Image = CType(resources.GetObject("Q仕入割戻明細累積BindingNavigatorSaveItem.Image"), System.Drawing.Image)
+        Me.Q仕入割戻明細累積BindingNavigatorSaveItem.Name = "Q仕入割戻明細累積BindingNavigatorSaveItem"
+        Me.Q仕入割戻明細累積BindingNavigatorSaveItem.Size = New System.Drawing.Size(29, 24)
+        Me.Q仕入割戻明細累積BindingNavigatorSaveItem.Text = "データの保存"
+        Me.Q仕入割戻明細累積BindingNavigatorSaveItem.Visible = False
+        '
+        'Q仕入割戻明細累積DataGridView
+        '
+        Me.Q仕入割戻明細累積DataGridView.AllowUserToAddRows = False
+        Me.Q仕入割戻明細累積DataGridView.AllowUserToDeleteRows = False
+        Me.Q仕入割戻明細累積DataGridView.AutoGenerateColumns = False
+        Me.Q仕入割戻明細累積DataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle1.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        DataGridViewCellStyle1.ForeColor = System.Drawing.Color.Blue
+        DataGridViewCellStyle1.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle1.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle1.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.Q仕入割戻明細累積DataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
+        Me.Q仕入割戻明細累積DataGridView.ColumnHeadersHeight = 29
+        Me.Q仕入割戻明細累積DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.伝票番号DataGridViewTextBoxColumn, Me.発注日付DataGridViewTextBoxColumn, Me.仕入日付DataGridViewTextBoxColumn, Me.仕入先コードDataGridViewTextBoxColumn, Me.取引先名DataGridViewTextBoxColumn, Me.仕入担当者コードDataGridViewTextBoxColumn, Me.担当者名DataGridViewTextBoxColumn, Me.仕入割戻額DataGridViewTextBoxColumn})
+        Me.Q仕入割戻明細累積DataGridView.DataSource = Me.Q仕入割戻明細累積BindingSource
+        Me.Q仕入割戻明細累積DataGridView.Location = New System.Drawing.Point(42, 107)
+        Me.Q仕入割戻明細累積DataGridView.Name = "Q仕入割戻明細累積DataGridView"
+        Me.Q仕入割戻明細累積DataGridView.ReadOnly = True
+        DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
+        DataGridViewCellStyle2.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        DataGridViewCellStyle2.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        DataGridViewCellStyle2.ForeColor = System.Drawing.Color.Blue
+        DataGridViewCellStyle2.SelectionBackColor = System.Drawing.SystemColors.Highlight
+        DataGridViewCellStyle2.SelectionForeColor = System.Drawing.SystemColors.HighlightText
+        DataGridViewCellStyle2.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
+        Me.Q仕入割戻明細累積DataGridView.RowHeadersDefaultCellStyle = DataGridViewCellStyle2
+        Me.Q仕入割戻明細累積DataGridView.RowHeadersWidth = 51
+        Me.Q仕入割戻明細累積DataGridView.RowTemplate.Height = 24
+        Me.Q仕入割戻明細累積DataGridView.Size = New System.Drawing.Size(1197, 668)
+        Me.Q仕入割戻明細累積DataGridView.TabIndex = 1
+        '
+        '伝票番号DataGridViewTextBoxColumn
+        '
+        Me.伝票番号DataGridViewTextBoxColumn.DataPropertyName = "伝票番号"
+        Me.伝票番号DataGridViewTextBoxColumn.HeaderText = "伝票番号"
+        Me.伝票番号DataGridViewTextBoxColumn.MinimumWidth = 6
+        Me.伝票番号DataGridViewTextBoxColumn.Name = "伝票番号DataGridViewTextBoxColumn"
+        Me.伝票番号DataGridViewTextBoxColumn.ReadOnly = True
+        Me.伝票番号DataGridViewTextBoxColumn.Width = 60
+        '
+        '発注日付DataGridViewTextBoxColumn
+        '
+        Me.発注日付DataGridViewTextBoxColumn.DataPropertyName = "発注日付"
+        Me.発注日付DataGridViewTextBoxColumn.HeaderText = "発注日付"
+        Me.発注日付DataGridViewTextBoxColumn.MinimumWidth = 6
+        Me.発注日付DataGridViewTextBoxColumn.Name = "発注日付DataGridViewTextBoxColumn"
+        Me.発注日付DataGridViewTextBoxColumn.ReadOnly = True
+        Me.発注日付DataGridViewTextBoxColumn.Width = 80
+        '
+        '仕入日付DataGridViewTextBoxColumn
+        '
+        Me.仕入日付DataGridViewTextBoxColumn.DataPropertyName = "仕入日付"
+        Me.仕入日付DataGridViewTextBoxColumn.HeaderText = "仕入日付"
+        Me.仕入日付DataGridViewTextBoxColumn.MinimumWidth = 6
+        Me.仕入日付DataGridViewTextBoxColumn.Name = "仕入日付DataGridViewTextBoxColumn"
+        Me.仕入日付DataGridViewTextBoxColumn.ReadOnly = True
+        Me.仕入日付DataGridViewTextBoxColumn.Width = 80
+        '
+        '仕入先コードDataGridViewTextBoxColumn
+        '
+        Me.仕入先コードDataGridViewTextBoxColumn.DataPropertyName = "仕入先コード"
+        Me.仕入先コードDataGridViewTextBoxColumn.HeaderText = "仕入先コード"
+        Me.仕入先コードDataGridViewTextBoxColumn.MinimumWidth = 6
+        Me.仕入先コードDataGridViewTextBoxColumn.Name = "仕入先コードDataGridViewTextBoxColumn"
+        Me.仕入先コードDataGridViewTextBoxColumn.ReadOnly = True
+        Me.仕入先コードDataGridViewTextBoxColumn.Width = 60
+        '
+        '取引先名DataGridViewTextBoxColumn
+        '
+        Me.取引先名DataGridViewTextBoxColumn.DataPropertyName = "取引先名"
+        Me.取引先名DataGridViewTextBoxColumn.HeaderText = "取引先名"
+        Me.取引先名DataGridViewTextBoxColumn.MinimumWidth = 6
+        Me.取引先名DataGridViewTextBoxColumn.Name = "取引先名DataGridViewTextBoxColumn"
+        Me.取引先名DataGridViewTextBoxColumn.ReadOnly = True
+        Me.取引先名DataGridViewTextBoxColumn.Width = 200
+        '
+        '仕入担当者コードDataGridViewTextBoxColumn
+        '
+        Me.仕入担当者コードDataGridViewTextBoxColumn.DataPropertyName = "仕入担当者コード"
+        Me.仕入担当者コードDataGridViewTextBoxColumn.HeaderText = "仕入担当者コード"
+        Me.仕入担当者コードDataGridViewTextBoxColumn.MinimumWidth = 6
+        Me.仕入担当者コードDataGridViewTextBoxColumn.Name = "仕入担当者コードDataGridViewTextBoxColumn"
+        Me.仕入担当者コードDataGridViewTextBoxColumn.ReadOnly = True
+        Me.仕入担当者コードDataGridViewTextBoxColumn.Width = 60
+        '
+        '担当者名DataGridViewTextBoxColumn
+        '
+        Me.担当者名DataGridViewTextBoxColumn.DataPropertyName = "担当者名"
+        Me.担当者名DataGridViewTextBoxColumn.HeaderText = "担当者名"
+        Me.担当者名DataGridViewTextBoxColumn.MinimumWidth = 6
+        Me.担当者名DataGridViewTextBoxColumn.Name = "担当者名DataGridViewTextBoxColumn"
+        Me.担当者名DataGridViewTextBoxColumn.ReadOnly = True
+        Me.担当者名DataGridViewTextBoxColumn.Width = 125
+        '
+        '仕入割戻額DataGridViewTextBoxColumn
+        '
+        Me.仕入割戻額DataGridViewTextBoxColumn.DataPropertyName = "仕入割戻額"
+        Me.仕入割戻額DataGridViewTextBoxColumn.HeaderText = "仕入割戻額"
+        Me.仕入割戻額DataGridViewTextBoxColumn.MinimumWidth = 6
+        Me.仕入割戻額DataGridViewTextBoxColumn.Name = "仕入割戻額DataGridViewTextBoxColumn"
+        Me.仕入割戻額DataGridViewTextBoxColumn.ReadOnly = True
+        Me.仕入割戻額DataGridViewTextBoxColumn.Width = 60
+        '
+        '印刷Button
+        '
+        Me.印刷Button.ForeColor = System.Drawing.Color.Blue
+        Me.印刷Button.Location = New System.Drawing.Point(300, 12)
+        Me.印刷Button.Name = "印刷Button"
+        Me.印刷Button.Size = New System.Drawing.Size(90, 30)
+        Me.印刷Button.TabIndex = 1040
+        Me.印刷Button.Text = "印刷"
+        Me.印刷Button.UseVisualStyleBackColor = True
+        '
+        '戻るButton
+        '
+        Me.戻るButton.ForeColor = System.Drawing.Color.Blue
+        Me.戻るButton.Location = New System.Drawing.Point(1180, 12)
+        Me.戻るButton.Name = "戻るButton"
+        Me.戻るButton.Size = New System.Drawing.Size(90, 30)
+        Me.戻るButton.TabIndex = 1039
+        Me.戻るButton.Text = "戻る"
+        Me.戻るButton.UseVisualStyleBackColor = True
+        '
+        '抽出Button
+        '
+        Me.抽出Button.ForeColor = System.Drawing.Color.Blue
+        Me.抽出Button.Location = New System.Drawing.Point(988, 12)
+        Me.抽出Button.Name = "抽出Button"
+        Me.抽出Button.Size = New System.Drawing.Size(90, 30)
+        Me.抽出Button.TabIndex = 1038
+        Me.抽出Button.Text = "抽出"
+        Me.抽出Button.UseVisualStyleBackColor = True
+        '
+        '抽出解除Button
+        '
+        Me.抽出解除Button.ForeColor = System.Drawing.Color.Blue
+        Me.抽出解除Button.Location = New System.Drawing.Point(1084, 12)
+        Me.抽出解除Button.Name = "抽出解除Button"
+        Me.抽出解除Button.Size = New System.Drawing.Size(90, 30)
+        Me.抽出解除Button.TabIndex = 1037
+        Me.抽出解除Button.Text = "抽出解除"
+        Me.抽出解除Button.UseVisualStyleBackColor = True
+        '
+        '開くButton
+        '
+        Me.開くButton.ForeColor = System.Drawing.Color.Blue
+        Me.開くButton.Location = New System.Drawing.Point(108, 12)
+        Me.開くButton.Name = "開くButton"
+        Me.開くButton.Size = New System.Drawing.Size(90, 30)
+        Me.開くButton.TabIndex = 1036
+        Me.開くButton.Text = "開く"
+        Me.開くButton.UseVisualStyleBackColor = True
+        '
+        'メニューButton
+        '
+        Me.メニューButton.ForeColor = System.Drawing.Color.Blue
+        Me.メニューButton.Location = New System.Drawing.Point(12, 12)
+        Me.メニューButton.Name = "メニューButton"
+        Me.メニューButton.Size = New System.Drawing.Size(90, 30)
+        Me.メニューButton.TabIndex = 1035
+        Me.メニューButton.Text = "終了"
+        Me.メニューButton.UseVisualStyleBackColor = True
+        '
+        '当期Button
+        '
+        Me.当期Button.ForeColor = System.Drawing.Color.Blue
+        Me.当期Button.Location = New System.Drawing.Point(204, 12)
+        Me.当期Button.Name = "当期Button"
+        Me.当期Button.Size = New System.Drawing.Size(90, 30)
+        Me.当期Button.TabIndex = 1041
+        Me.当期Button.Text = "当期"
+        Me.当期Button.UseVisualStyleBackColor = True
+        '
+        '仕入割戻額計TextBox
+        '
+        Me.仕入割戻額計TextBox.BackColor = System.Drawing.Color.White
+        Me.仕入割戻額計TextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.仕入割戻額計TextBox.Enabled = False
+        Me.仕入割戻額計TextBox.ForeColor = System.Drawing.Color.Black
+        Me.仕入割戻額計TextBox.Location = New System.Drawing.Point(998, 781)
+        Me.仕入割戻額計TextBox.Name = "仕入割戻額計TextBox"
+        Me.仕入割戻額計TextBox.Size = New System.Drawing.Size(77, 22)
+        Me.仕入割戻額計TextBox.TabIndex = 1051
+        Me.仕入割戻額計TextBox.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        '抽出ComboBox2
+        '
+        Me.抽出ComboBox2.Location = New System.Drawing.Point(1022, 79)
+        Me.抽出ComboBox2.Name = "抽出ComboBox2"
+        Me.抽出ComboBox2.Size = New System.Drawing.Size(217, 22)
+        Me.抽出ComboBox2.TabIndex = 1054
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.ForeColor = System.Drawing.Color.Blue
+        Me.Label1.Location = New System.Drawing.Point(785, 82)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(75, 15)
+        Me.Label1.TabIndex = 1053
+        Me.Label1.Text = "抽出条件："
+        '
+        '抽出ComboBox
+        '
+        Me.抽出ComboBox.DisplayMember = "取引先コード"
+        Me.抽出ComboBox.DropDownWidth = 100
+        Me.抽出ComboBox.FormattingEnabled = True
+        Me.抽出ComboBox.Items.AddRange(New Object() {"仕入先コード", "取引先名", "仕入担当者コード", "担当者名"})
+        Me.抽出ComboBox.Location = New System.Drawing.Point(866, 79)
+        Me.抽出ComboBox.MaxDropDownItems = 16
+        Me.抽出ComboBox.Name = "抽出ComboBox"
+        Me.抽出ComboBox.Size = New System.Drawing.Size(150, 23)
+        Me.抽出ComboBox.TabIndex = 1052
+        '
+        'キャプションLabel
+        '
+        Me.キャプションLabel.Font = New System.Drawing.Font("MS UI Gothic", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.キャプションLabel.ForeColor = System.Drawing.Color.Red
+        Me.キャプションLabel.Location = New System.Drawing.Point(42, 45)
+        Me.キャプションLabel.Name = "キャプションLabel"
+        Me.キャプションLabel.Size = New System.Drawing.Size(1197, 30)
+        Me.キャプションLabel.TabIndex = 1063
+        Me.キャプションLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        '件数TextBox
+        '
+        Me.件数TextBox.Location = New System.Drawing.Point(42, 79)
+        Me.件数TextBox.Name = "件数TextBox"
+        Me.件数TextBox.Size = New System.Drawing.Size(40, 22)
+        Me.件数TextBox.TabIndex = 1062
+        '
+        '件数Label
+        '
+        Me.件数Label.AutoSize = True
+        Me.件数Label.ForeColor = System.Drawing.Color.Blue
+        Me.件数Label.Location = New System.Drawing.Point(88, 82)
+        Me.件数Label.Name = "件数Label"
+        Me.件数Label.Size = New System.Drawing.Size(22, 15)
+        Me.件数Label.TabIndex = 1061
+        Me.件数Label.Text = "件"
+        '
+        '仕入割戻明細累積
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1282, 853)
+        Me.Controls.Add(Me.キャプションLabel)
+        Me.Controls.Add(Me.件数TextBox)
+        Me.Controls.Add(Me.件数Label)
+        Me.Controls.Add(Me.抽出ComboBox2)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.抽出ComboBox)
+        Me.Controls.Add(Me.仕入割戻額計TextBox)
+        Me.Controls.Add(Me.当期Button)
+        Me.Controls.Add(Me.印刷Button)
+        Me.Controls.Add(Me.戻るButton)
+        Me.Controls.Add(Me.抽出Button)
+        Me.Controls.Add(Me.抽出解除Button)
+        Me.Controls.Add(Me.開くButton)
+        Me.Controls.Add(Me.メニューButton)
+        Me.Controls.Add(Me.Q仕入割戻明細累積DataGridView)
+        Me.Controls.Add(Me.Q仕入割戻明細累積BindingNavigator)
+        Me.Name = "仕入割戻明細累積"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "仕入割戻明細累積"
+        CType(Me.__VisualBasic汎用売上帳_SQLDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Q仕入割戻明細累積BindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Q仕入割戻明細累積BindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.Q仕入割戻明細累積BindingNavigator.ResumeLayout(False)
+        Me.Q仕入割戻明細累積BindingNavigator.PerformLayout()
+        CType(Me.Q仕入割戻明細累積DataGridView, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
+    Friend WithEvents __VisualBasic汎用売上帳_SQLDataSet As VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSet
+    Friend WithEvents Q仕入割戻明細累積BindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Q仕入割戻明細累積TableAdapter As VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.Q仕入割戻明細累積TableAdapter
+    Friend WithEvents TableAdapterManager As VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Q仕入割戻明細累積BindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Q仕入割戻明細累積BindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Q仕入割戻明細累積DataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents 印刷Button As System.Windows.Forms.Button
+    Friend WithEvents 戻るButton As System.Windows.Forms.Button
+    Friend WithEvents 抽出Button As System.Windows.Forms.Button
+    Friend WithEvents 抽出解除Button As System.Windows.Forms.Button
+    Friend WithEvents 開くButton As System.Windows.Forms.Button
+    Friend WithEvents メニューButton As System.Windows.Forms.Button
+    Friend WithEvents 当期Button As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn8 As DataGridViewTextBoxColumn
+    Friend WithEvents 伝票番号DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 発注日付DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 仕入日付DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 仕入先コードDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 取引先名DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 仕入担当者コードDataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 担当者名DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 仕入割戻額DataGridViewTextBoxColumn As DataGridViewTextBoxColumn
+    Friend WithEvents 仕入割戻額計TextBox As TextBox
+    Friend WithEvents 抽出ComboBox2 As TextBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents 抽出ComboBox As ComboBox
+    Friend WithEvents キャプションLabel As Label
+    Friend WithEvents 件数TextBox As TextBox
+    Friend WithEvents 件数Label As Label
+    Friend WithEvents HelpProvider1 As HelpProvider
+End Class
