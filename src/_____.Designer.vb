@@ -5,6 +5,11 @@ Option Explicit On
 Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
     Inherits Global.System.Data.DataSet
 
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class T入庫出庫伝票データDataTable
         Inherits Global.System.Data.TypedTableBase(Of T入庫出庫伝票データRow)
 
@@ -48,6 +53,15 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
 
         Private column入力日 As Global.System.Data.DataColumn
 
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "T入庫出庫伝票データ"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Friend Sub New(ByVal table As Global.System.Data.DataTable)
