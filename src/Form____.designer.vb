@@ -68,6 +68,7 @@ Partial Class 支店編集
         Me.SITENBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.SITENBindingNavigator.BindingSource = Me.SITENBindingSource
         Me.SITENBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.SITENBindingNavigator.CountItemFormat = "/ {0}"
         Me.SITENBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.SITENBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.SITENBindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

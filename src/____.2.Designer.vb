@@ -207,6 +207,7 @@ Partial Class 銀行編集
         Me.GINKOUBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.GINKOUBindingNavigator.BindingSource = Me.GINKOUBindingSource
         Me.GINKOUBindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.GINKOUBindingNavigator.CountItemFormat = "/ {0}"
         Me.GINKOUBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.GINKOUBindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.GINKOUBindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

@@ -243,6 +243,7 @@ Partial Class 銀行支店一覧
         Me.BindingNavigator.AddNewItem = Nothing
         Me.BindingNavigator.BindingSource = Me.QSITENBindingSource
         Me.BindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.BindingNavigator.CountItemFormat = "/ {0}"
         Me.BindingNavigator.DeleteItem = Nothing
         Me.BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

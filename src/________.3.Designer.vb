@@ -117,6 +117,7 @@ Partial Class 売上値引明細当期
         Me.Q売上値引明細当期BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.Q売上値引明細当期BindingNavigator.BindingSource = Me.Q売上値引明細当期BindingSource
         Me.Q売上値引明細当期BindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.Q売上値引明細当期BindingNavigator.CountItemFormat = "/ {0}"
         Me.Q売上値引明細当期BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.Q売上値引明細当期BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Q売上値引明細当期BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

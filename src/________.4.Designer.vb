@@ -115,6 +115,7 @@ Partial Class 売上値引明細累積
         Me.Q売上値引明細累積BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.Q売上値引明細累積BindingNavigator.BindingSource = Me.Q売上値引明細累積BindingSource
         Me.Q売上値引明細累積BindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.Q売上値引明細累積BindingNavigator.CountItemFormat = "/ {0}"
         Me.Q売上値引明細累積BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.Q売上値引明細累積BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Q売上値引明細累積BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)

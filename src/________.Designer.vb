@@ -117,6 +117,7 @@ Partial Class 仕入割戻明細当期
         Me.Q仕入割戻明細当期BindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.Q仕入割戻明細当期BindingNavigator.BindingSource = Me.Q仕入割戻明細当期BindingSource
         Me.Q仕入割戻明細当期BindingNavigator.CountItem = Me.BindingNavigatorCountItem
+        Me.Q仕入割戻明細当期BindingNavigator.CountItemFormat = "/ {0}"
         Me.Q仕入割戻明細当期BindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.Q仕入割戻明細当期BindingNavigator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.Q仕入割戻明細当期BindingNavigator.ImageScalingSize = New System.Drawing.Size(20, 20)
