@@ -16,7 +16,7 @@ trap 'kill $SERVER 2>/dev/null' EXIT
 for i in $(seq 100); do grep -q listening run/sqlserver.log && break; kill -0 $SERVER || { cat run/sqlserver.log; exit 1; }; sleep 0.2; done
 if [ "$1" = test ]; then
   if [ -z "$DISPLAY" ]; then Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & export DISPLAY=:99; fi
-  dotnet test tests/VisualBasic.Tests.vbproj -nologo
+  dotnet test tests/VisualBasic.Tests.vbproj -nologo "${@:2}"
 else
   dotnet build src/VisualBasic.vbproj -nologo -v q
   mono src/bin/Debug/net48/VisualBasic汎用売上帳.exe "$@"

@@ -266,6 +266,7 @@ Partial Class 支店編集
         '
         'SITENDataGridView
         '
+        Me.SITENDataGridView.AllowUserToAddRows = False
         Me.SITENDataGridView.AutoGenerateColumns = False
         Me.SITENDataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft

@@ -140,6 +140,7 @@ Partial Class 銀行編集
         '
         'GINKOUDataGridView
         '
+        Me.GINKOUDataGridView.AllowUserToAddRows = False
         Me.GINKOUDataGridView.AutoGenerateColumns = False
         Me.GINKOUDataGridView.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer))
         DataGridViewCellStyle4.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
