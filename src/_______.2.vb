@@ -122,7 +122,7 @@ Partial Public Class 取引先マスター
                             If ImmGetOpenStatus(imeContext) = 0 Then
                                 ' Codes below 32 are control keys such as Backspace, Tab and
                                 ' Enter, and are not reported.
-                                If m.WParam.ToInt32 >= 32 Then RaiseEvent Converted(Chr(m.WParam.ToInt32), Chr(m.WParam.ToInt32))
+                                If m.WParam.ToInt32 >= 32 Then RaiseEvent Converted(ChrW(m.WParam.ToInt32), ChrW(m.WParam.ToInt32))
                             End If
                             ImmReleaseContext(Me.Handle.ToInt32, imeContext)
                     End Select

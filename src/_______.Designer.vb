@@ -1437,7 +1437,7 @@ Partial Public Class 取引先マスター
         '商品コード件数TextBox
         '
         Me.商品コード件数TextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.商品コード件数TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q取引先コード件数BindingSource1, "取引先コード件数", True))
+        Me.取引先コード件数TextBox2.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.Q取引先コード件数BindingSource1, "取引先コード件数", True))
         Me.商品コード件数TextBox.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.商品コード件数TextBox.Location = New System.Drawing.Point(843, 247)
         Me.商品コード件数TextBox.Name = "商品コード件数TextBox"

@@ -4,4 +4,14 @@ Module Program
         Application.EnableVisualStyles()
         Application.Run(CType(CallByName(My.Forms, If(args.Length > 0, args(0), "取引先マスター"), CallType.Get), Form))
     End Sub
+
+    ' URL (メールの mailto: を含む) をデスクトップで開く。Mono の Process.Start は URL を既定のアプリに渡さないので、
+    ' Linux ではデスクトップの起動役 xdg-open に渡す
+    Sub デスクトップで開く(ByVal target As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            Process.Start("xdg-open", """" & target & """")
+        Else
+            Process.Start(target)
+        End If
+    End Sub
 End Module
