@@ -7,6 +7,8 @@ cd "$(dirname "$0")"
 mkdir -p run
 export PATH="$PWD/stubs/bin:$PATH" MONO_IOMAP=all
 export ACCESS_STUB_LOG="${ACCESS_STUB_LOG:-$PWD/run/access-stub.log}" DESKTOP_STUB_LOG="${DESKTOP_STUB_LOG:-$PWD/run/desktop-stub.log}"
+# Mono opens the folder C:\Photos\PDF (フォルダを開く) as /Photos/PDF: the desktop stand-in stands there too
+[ -e /Photos/PDF ] || { mkdir -p /Photos && ln -s "$PWD/stubs/bin/desktop-stub" /Photos/PDF; } 2>/dev/null || true
 dotnet build stubs/SqlServer/SqlServer.vbproj -nologo -v q
 if [ "$1" = test ]; then DB=run/test.sqlite; else DB=run/VisualBasic汎用売上帳_SQL.sqlite; fi
 export VB_SQLITE_DB="$PWD/$DB"
