@@ -712,7 +712,7 @@ Partial Class 仕入入庫伝票
         '
         '入力日TextBox
         '
-        Me.入力日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T入庫出庫伝票データBindingSource, "入力日", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy/MM/dd"))
+        Me.入力日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T入庫出庫伝票データBindingSource, "入力日", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "", "yyyy/MM/dd"))
         Me.入力日TextBox.Location = New System.Drawing.Point(680, 17)
         Me.入力日TextBox.Name = "入力日TextBox"
         Me.入力日TextBox.Size = New System.Drawing.Size(100, 22)
@@ -728,7 +728,7 @@ Partial Class 仕入入庫伝票
         '
         '発注日付TextBox
         '
-        Me.発注日付TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T入庫出庫伝票データBindingSource, "発注日付", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy/MM/dd"))
+        Me.発注日付TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T入庫出庫伝票データBindingSource, "発注日付", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "", "yyyy/MM/dd"))
         Me.発注日付TextBox.Location = New System.Drawing.Point(680, 49)
         Me.発注日付TextBox.Name = "発注日付TextBox"
         Me.発注日付TextBox.Size = New System.Drawing.Size(100, 22)
@@ -744,7 +744,7 @@ Partial Class 仕入入庫伝票
         '
         '仕入日付TextBox
         '
-        Me.仕入日付TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T入庫出庫伝票データBindingSource, "仕入日付", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy/MM/dd"))
+        Me.仕入日付TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T入庫出庫伝票データBindingSource, "仕入日付", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "", "yyyy/MM/dd"))
         Me.仕入日付TextBox.Location = New System.Drawing.Point(680, 81)
         Me.仕入日付TextBox.Name = "仕入日付TextBox"
         Me.仕入日付TextBox.Size = New System.Drawing.Size(100, 22)
@@ -760,7 +760,7 @@ Partial Class 仕入入庫伝票
         '
         '支払予定日TextBox
         '
-        Me.支払予定日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T入庫出庫伝票データBindingSource, "支払予定日", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Nothing, "yyyy/MM/dd"))
+        Me.支払予定日TextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T入庫出庫伝票データBindingSource, "支払予定日", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, "", "yyyy/MM/dd"))
         Me.支払予定日TextBox.Location = New System.Drawing.Point(680, 113)
         Me.支払予定日TextBox.Name = "支払予定日TextBox"
         Me.支払予定日TextBox.Size = New System.Drawing.Size(100, 22)
