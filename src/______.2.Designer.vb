@@ -363,6 +363,7 @@ Partial Class 売上出庫明細
         '
         'T入庫出庫明細データDataGridView
         '
+        Me.T入庫出庫明細データDataGridView.AllowUserToAddRows = False
         Me.T入庫出庫明細データDataGridView.AutoGenerateColumns = False
         Me.T入庫出庫明細データDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T入庫出庫明細データDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.伝票番号DataGridViewTextBoxColumn1, Me.明細番号DataGridViewTextBoxColumn1, Me.入庫商品コードDataGridViewTextBoxColumn, Me.入庫数量DataGridViewTextBoxColumn, Me.入庫チェックDataGridViewCheckBoxColumn, Me.仕入価格DataGridViewTextBoxColumn, Me.出庫商品コードDataGridViewTextBoxColumn1, Me.出庫数量DataGridViewTextBoxColumn1, Me.出庫チェックDataGridViewCheckBoxColumn1, Me.販売価格DataGridViewTextBoxColumn1, Me.売上掛け率DataGridViewTextBoxColumn1})
@@ -475,6 +476,7 @@ Partial Class 売上出庫明細
         '
         'Q売上出庫明細DataGridView
         '
+        Me.Q売上出庫明細DataGridView.AllowUserToAddRows = False
         Me.Q売上出庫明細DataGridView.AutoGenerateColumns = False
         Me.Q売上出庫明細DataGridView.ColumnHeadersHeight = 29
         Me.Q売上出庫明細DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.伝票番号DataGridViewTextBoxColumn, Me.売上日付DataGridViewTextBoxColumn, Me.出庫商品コードDataGridViewTextBoxColumn, Me.商品名DataGridViewTextBoxColumn, Me.分類コードDataGridViewTextBoxColumn, Me.分類名DataGridViewTextBoxColumn, Me.標準価格DataGridViewTextBoxColumn, Me.売上掛け率DataGridViewTextBoxColumn, Me.販売価格DataGridViewTextBoxColumn, Me.出庫数量DataGridViewTextBoxColumn, Me.売上合計DataGridViewTextBoxColumn, Me.出庫チェックDataGridViewCheckBoxColumn, Me.明細番号DataGridViewTextBoxColumn})

@@ -158,6 +158,7 @@ Partial Class 仕入入庫明細
         '
         'Q仕入入庫明細DataGridView
         '
+        Me.Q仕入入庫明細DataGridView.AllowUserToAddRows = False
         Me.Q仕入入庫明細DataGridView.AutoGenerateColumns = False
         Me.Q仕入入庫明細DataGridView.ColumnHeadersHeight = 29
         Me.Q仕入入庫明細DataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.伝票番号DataGridViewTextBoxColumn, Me.仕入日付DataGridViewTextBoxColumn, Me.入庫商品コードDataGridViewTextBoxColumn, Me.商品名DataGridViewTextBoxColumn, Me.分類コードDataGridViewTextBoxColumn, Me.分類名DataGridViewTextBoxColumn, Me.仕入価格DataGridViewTextBoxColumn, Me.入庫数量DataGridViewTextBoxColumn, Me.仕入合計DataGridViewTextBoxColumn, Me.入庫チェックDataGridViewCheckBoxColumn, Me.明細番号DataGridViewTextBoxColumn})
@@ -263,6 +264,7 @@ Partial Class 仕入入庫明細
         '
         'T入庫出庫明細データDataGridView
         '
+        Me.T入庫出庫明細データDataGridView.AllowUserToAddRows = False
         Me.T入庫出庫明細データDataGridView.AutoGenerateColumns = False
         Me.T入庫出庫明細データDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.T入庫出庫明細データDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.伝票番号DataGridViewTextBoxColumn2, Me.明細番号DataGridViewTextBoxColumn2, Me.入庫商品コードDataGridViewTextBoxColumn2, Me.入庫数量DataGridViewTextBoxColumn2, Me.入庫チェックDataGridViewCheckBoxColumn2, Me.仕入価格DataGridViewTextBoxColumn2, Me.出庫商品コードDataGridViewTextBoxColumn2, Me.出庫数量DataGridViewTextBoxColumn2, Me.出庫チェックDataGridViewCheckBoxColumn2, Me.販売価格DataGridViewTextBoxColumn2, Me.売上掛け率DataGridViewTextBoxColumn2})

@@ -504,7 +504,7 @@ GO
 
 CREATE VIEW [dbo].[Q仕入割戻明細累積] AS
 SELECT d.伝票番号, d.発注日付, d.仕入日付, d.仕入先コード, ISNULL(t.取引先名, N'') AS 取引先名, d.仕入担当者コード,
-    ISNULL(s.担当者名, N'') AS 担当者名, d.仕入調整額 AS 仕入割戻額
+    ISNULL(s.担当者名, N'') AS 担当者名, ISNULL(d.仕入調整額, 0) AS 仕入割戻額
 FROM dbo.T入庫出庫伝票データ AS d
     INNER JOIN dbo.T会社情報 AS k ON d.伝票番号 LIKE CONCAT(k.仕入頭文字, N'%')
     LEFT OUTER JOIN dbo.T取引先マスター AS t ON t.取引先コード = d.仕入先コード
@@ -513,7 +513,7 @@ GO
 
 CREATE VIEW [dbo].[Q仕入割戻明細当期] AS
 SELECT d.伝票番号, d.発注日付, d.仕入日付, d.仕入先コード, ISNULL(t.取引先名, N'') AS 取引先名, d.仕入担当者コード,
-    ISNULL(s.担当者名, N'') AS 担当者名, d.仕入調整額 AS 仕入割戻額, k.自, k.至
+    ISNULL(s.担当者名, N'') AS 担当者名, ISNULL(d.仕入調整額, 0) AS 仕入割戻額, k.自, k.至
 FROM dbo.T入庫出庫伝票データ AS d
     INNER JOIN dbo.T会社情報 AS k ON d.伝票番号 LIKE CONCAT(k.仕入頭文字, N'%') AND d.仕入日付 BETWEEN k.自 AND k.至
     LEFT OUTER JOIN dbo.T取引先マスター AS t ON t.取引先コード = d.仕入先コード
@@ -522,7 +522,7 @@ GO
 
 CREATE VIEW [dbo].[Q売上値引明細累積] AS
 SELECT d.伝票番号, d.受注日付, d.売上日付, d.取引先コード, ISNULL(t.取引先名, N'') AS 取引先名, d.売上担当者コード,
-    ISNULL(s.担当者名, N'') AS 担当者名, d.値引額 AS 売上値引額
+    ISNULL(s.担当者名, N'') AS 担当者名, ISNULL(d.値引額, 0) AS 売上値引額
 FROM dbo.T入庫出庫伝票データ AS d
     INNER JOIN dbo.T会社情報 AS k ON d.伝票番号 LIKE CONCAT(k.売上頭文字, N'%')
     LEFT OUTER JOIN dbo.T取引先マスター AS t ON t.取引先コード = d.取引先コード
@@ -531,7 +531,7 @@ GO
 
 CREATE VIEW [dbo].[Q売上値引明細当期] AS
 SELECT d.伝票番号, d.受注日付, d.売上日付, d.取引先コード, ISNULL(t.取引先名, N'') AS 取引先名, d.売上担当者コード,
-    ISNULL(s.担当者名, N'') AS 担当者名, d.値引額 AS 売上値引額, k.自, k.至
+    ISNULL(s.担当者名, N'') AS 担当者名, ISNULL(d.値引額, 0) AS 売上値引額, k.自, k.至
 FROM dbo.T入庫出庫伝票データ AS d
     INNER JOIN dbo.T会社情報 AS k ON d.伝票番号 LIKE CONCAT(k.売上頭文字, N'%') AND d.売上日付 BETWEEN k.自 AND k.至
     LEFT OUTER JOIN dbo.T取引先マスター AS t ON t.取引先コード = d.取引先コード
