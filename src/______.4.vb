@@ -162,7 +162,7 @@ Partial Public Class 売上出庫伝票
             newcol4 = Convert.ToString(Double.Parse(drv("標準価格")) * col4 / 100)
             '販売価格ダミーに反映
             販売価格TextBoxダミー.Text = newcol4
-            販売価格TextBox.Text = Val(販売価格TextBoxダミー.Text) * 1000
+            販売価格TextBox.Text = Val(販売価格TextBoxダミー.Text)
         Else
         End If
     End Sub

@@ -546,9 +546,7 @@ SELECT d.伝票番号,
     CAST((SUM(ISNULL(m.仕入価格, 0) * ISNULL(m.入庫数量, 0)) - ISNULL(d.仕入調整額, 0)) * ISNULL(d.仕入消費税率, 0) / 100 AS INT) AS 消費税額,
     CAST(SUM(ISNULL(m.仕入価格, 0) * ISNULL(m.入庫数量, 0)) - ISNULL(d.仕入調整額, 0)
         + (SUM(ISNULL(m.仕入価格, 0) * ISNULL(m.入庫数量, 0)) - ISNULL(d.仕入調整額, 0)) * ISNULL(d.仕入消費税率, 0) / 100 AS INT) AS 支払金額
-FROM dbo.T抽出 AS x
-    INNER JOIN dbo.T入庫出庫伝票データ AS d ON d.伝票番号 = x.伝票番号抽出
-    INNER JOIN dbo.T会社情報 AS k ON d.伝票番号 LIKE CONCAT(k.仕入頭文字, N'%')
+FROM dbo.T入庫出庫伝票データ AS d
     LEFT OUTER JOIN dbo.T入庫出庫明細データ AS m ON m.伝票番号 = d.伝票番号
 GROUP BY d.伝票番号, d.仕入消費税率, d.仕入調整額
 GO
@@ -561,9 +559,7 @@ SELECT d.伝票番号,
     CAST((SUM(ISNULL(m.販売価格, 0) * ISNULL(m.出庫数量, 0)) - ISNULL(d.値引額, 0)) * ISNULL(d.売上消費税率, 0) / 100 AS INT) AS 消費税額,
     CAST(SUM(ISNULL(m.販売価格, 0) * ISNULL(m.出庫数量, 0)) - ISNULL(d.値引額, 0)
         + (SUM(ISNULL(m.販売価格, 0) * ISNULL(m.出庫数量, 0)) - ISNULL(d.値引額, 0)) * ISNULL(d.売上消費税率, 0) / 100 AS INT) AS 入金金額
-FROM dbo.T抽出 AS x
-    INNER JOIN dbo.T入庫出庫伝票データ AS d ON d.伝票番号 = x.伝票番号抽出
-    INNER JOIN dbo.T会社情報 AS k ON d.伝票番号 LIKE CONCAT(k.売上頭文字, N'%')
+FROM dbo.T入庫出庫伝票データ AS d
     LEFT OUTER JOIN dbo.T入庫出庫明細データ AS m ON m.伝票番号 = d.伝票番号
 GROUP BY d.伝票番号, d.売上消費税率, d.値引額
 GO

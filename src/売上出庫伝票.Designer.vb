@@ -224,8 +224,8 @@ Partial Class 売上出庫伝票
         '
         'T入庫出庫明細データBindingSource
         '
-        Me.T入庫出庫明細データBindingSource.DataMember = "FK_T入庫出庫明細データ_T入庫出庫伝票データ"
-        Me.T入庫出庫明細データBindingSource.DataSource = Me.T入庫出庫伝票データBindingSource
+        Me.T入庫出庫明細データBindingSource.DataMember = "T入庫出庫明細データ"
+        Me.T入庫出庫明細データBindingSource.DataSource = Me.__VisualBasic汎用売上帳_SQLDataSet
         '
         'Q売上出庫伝票BindingSource
         '
