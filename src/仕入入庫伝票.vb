@@ -235,6 +235,10 @@ Partial Public Class 仕入入庫伝票
         明細("出庫チェック") = False
         ' Under Mono AddNew leaves the position on the line that was current.
         Me.T入庫出庫明細データBindingSource.Position = Me.T入庫出庫明細データBindingSource.IndexOf(明細)
+        ' No product is picked yet and the price starts empty, so picking any product (even the one
+        ' the list still shows) fills the price and writes it to the new line.
+        商品抽出ComboBox.SelectedIndex = -1
+        仕入価格TextBoxダミー.Text = ""
     End Sub
 
     Private Sub 変更Button2_Click(sender As Object, e As EventArgs) Handles 変更Button2.Click
@@ -293,7 +297,7 @@ Partial Public Class 仕入入庫伝票
     End Sub
 
     Private Sub 発注日付TextBox_Leave(sender As Object, e As EventArgs) Handles 発注日付TextBox.Leave
-        If Not MonthCalendar1.Focused Then MonthCalendar1.Visible = False
+        If ActiveControl IsNot MonthCalendar1 Then MonthCalendar1.Visible = False
     End Sub
 
     Private Sub 仕入日付TextBox_Enter(sender As Object, e As EventArgs) Handles 仕入日付TextBox.Enter
@@ -301,7 +305,7 @@ Partial Public Class 仕入入庫伝票
     End Sub
 
     Private Sub 仕入日付TextBox_Leave(sender As Object, e As EventArgs) Handles 仕入日付TextBox.Leave
-        If Not MonthCalendar2.Focused Then MonthCalendar2.Visible = False
+        If ActiveControl IsNot MonthCalendar2 Then MonthCalendar2.Visible = False
     End Sub
 
     Private Sub 支払予定日TextBox_Enter(sender As Object, e As EventArgs) Handles 支払予定日TextBox.Enter
@@ -309,7 +313,7 @@ Partial Public Class 仕入入庫伝票
     End Sub
 
     Private Sub 支払予定日TextBox_Leave(sender As Object, e As EventArgs) Handles 支払予定日TextBox.Leave
-        If Not MonthCalendar3.Focused Then MonthCalendar3.Visible = False
+        If ActiveControl IsNot MonthCalendar3 Then MonthCalendar3.Visible = False
     End Sub
 
     ''' <summary>
