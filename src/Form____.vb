@@ -43,6 +43,8 @@ Public Class 支店編集
         ' EndEdit commits the cell being edited into the table. Without it, that row's change is
         ' not sent by Update.
         SITENBindingSource.EndEdit()
+        ' Mono's DataView reports a committed new row as added twice (a blank extra grid line); redraw.
+        SITENBindingSource.ResetBindings(False)
         SITENTableAdapter.Update(__VisualBasic汎用売上帳_SQLDataSet.SITEN)
 
 
@@ -57,6 +59,8 @@ Public Class 支店編集
     Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click
 
         BindingNavigatorAddNewItem.PerformClick()
+        ' Mono's BindingSource.AddNew leaves Position where it was; the new row is the last one.
+        SITENBindingSource.MoveLast()
 
     End Sub
 
@@ -76,7 +80,11 @@ Public Class 支店編集
         Cursor = Cursors.WaitCursor
         ' Validate pushes the focused control's value into the binding before EndEdit.
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's cell being edited is committed here.
+        SITENDataGridView.EndEdit()
         SITENBindingSource.EndEdit()
+        ' Mono's DataView reports a committed new row as added twice (a blank extra grid line); redraw.
+        SITENBindingSource.ResetBindings(False)
         SITENTableAdapter.Update(__VisualBasic汎用売上帳_SQLDataSet)
 
         MsgBox("  保存しました。  ", vbInformation)

@@ -38,6 +38,8 @@ Public Class 銀行編集
         Me.Cursor = Cursors.WaitCursor
         ' EndEdit commits the pending row so that Update sends it.
         GINKOUBindingSource.EndEdit()
+        ' Mono's DataView reports a committed new row as added twice (a blank extra grid line); redraw.
+        GINKOUBindingSource.ResetBindings(False)
         GINKOUTableAdapter.Update(Me.__VisualBasic汎用売上帳_SQLDataSet.GINKOU)
         キャプションLabel.Text = "保存しました。"
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
@@ -47,6 +49,8 @@ Public Class 銀行編集
 
     Private Sub 新規登録Button_Click(sender As System.Object, e As System.EventArgs) Handles 新規登録Button.Click
         Me.BindingNavigatorAddNewItem.PerformClick()
+        ' Mono's BindingSource.AddNew leaves Position where it was; the new row is the last one.
+        Me.GINKOUBindingSource.MoveLast()
     End Sub
 
     Private Sub 削除Button_Click(sender As System.Object, e As System.EventArgs) Handles 削除Button.Click
@@ -60,7 +64,11 @@ Public Class 銀行編集
         Me.Cursor = Cursors.WaitCursor
         ' Validate commits the grid cell being edited before EndEdit.
         Me.Validate()
+        ' Mono's Validate does nothing, so the grid's cell being edited is committed here.
+        Me.GINKOUDataGridView.EndEdit()
         Me.GINKOUBindingSource.EndEdit()
+        ' Mono's DataView reports a committed new row as added twice (a blank extra grid line); redraw.
+        Me.GINKOUBindingSource.ResetBindings(False)
         Me.GINKOUTableAdapter.Update(Me.__VisualBasic汎用売上帳_SQLDataSet)
         MsgBox("  保存しました。  ", MsgBoxStyle.Information)
         Me.Cursor = Cursors.Default

@@ -57,13 +57,13 @@ Public Class 商品ツリー
 
         Dim treeNode = e.Node
         ' Top-level nodes are categories; only product nodes open the master, searched by the
-        ' first five characters of the node text.
+        ' code before the space in the node text (商品コード is a number of any length).
         If treeNode.Parent Is Nothing Then
             Dim 商品マスター = New 商品マスター
         Else
             Dim 耕品マスターForm = New 商品マスター
             商品マスター.Show()
-            商品マスター.商品コードComboBox.Text = Strings.Left(treeNode.Text, 5)
+            商品マスター.商品コードComboBox.Text = Strings.Left(treeNode.Text, InStr(treeNode.Text, " ") - 1)
             商品マスター.検索Button.PerformClick()
             Close()
         End If

@@ -20,4 +20,17 @@ Public Class 銀行編集Tests
         Assert.Equal("みずほ銀行", g.GINKOUDataGridView.Rows(0).Cells(2).Value)
         g.Close()
     End Sub
+
+    <Fact>
+    Public Sub 削除の確認にいいえと答えると行は残る()
+        FreshDatabase()
+        Sql("INSERT INTO GINKOU (銀行コード, 銀行名) VALUES (@p0, @p1)", "0001", "みずほ銀行")
+        Dim f As New 銀行編集()
+        f.Show()
+        Assert.Contains("削除しますか", AnswerMessageBox(DialogResult.No, AddressOf f.削除Button.PerformClick))
+        Assert.Equal(1, f.GINKOUBindingSource.Count)
+        AnswerMessageBox(DialogResult.OK, AddressOf f.保存Button.PerformClick)
+        Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM GINKOU")))
+        f.Close()
+    End Sub
 End Class
