@@ -19,16 +19,8 @@ Partial Public Class 仕入入庫伝票
         明細合計表示(伝票番号ComboBox.Text)
 
         For Each c As Control In New Control() {入力日TextBox, 発注日付TextBox, 仕入日付TextBox, 支払予定日TextBox, 入庫数量ComboBox}
-            AddHandler c.DataBindings("Text").Parse, AddressOf 空欄Parse
+            AddHandler c.DataBindings("Text").Parse, AddressOf 空欄をNullにする
         Next
-    End Sub
-
-    ''' <summary>
-    ''' An emptied box clears its column, as .NET's formatting does. Mono's binding would store
-    ''' 0001/01/01 for an empty date (which SQL Server refuses) and reject an empty number.
-    ''' </summary>
-    Private Sub 空欄Parse(sender As Object, e As ConvertEventArgs)
-        If Convert.ToString(e.Value) = "" Then e.Value = DBNull.Value
     End Sub
 
     ''' <summary>
@@ -44,18 +36,6 @@ Partial Public Class 仕入入庫伝票
     Private Sub 明細合計表示(伝票番号 As String)
         Me.Q仕入入庫明細抽出TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q仕入入庫明細抽出, 伝票番号)
         Me.T入庫出庫明細データBindingSource.Filter = 伝票番号条件(伝票番号)
-
-        ' The totals query sums the vouchers whose numbers stand in T抽出, so this form's number
-        ' is written there (under its own key) first.
-        Dim 抽出 As __VisualBasic汎用売上帳_SQLDataSet.T抽出DataTable = Me.__VisualBasic汎用売上帳_SQLDataSet.T抽出
-        Me.T抽出TableAdapter.Fill(抽出)
-        Dim row As __VisualBasic汎用売上帳_SQLDataSet.T抽出Row = 抽出.FindByキーコード("仕入入庫伝票")
-        If row Is Nothing Then
-            抽出.AddT抽出Row("仕入入庫伝票", 伝票番号)
-        Else
-            row.伝票番号抽出 = 伝票番号
-        End If
-        Me.T抽出TableAdapter.Update(抽出)
 
         Me.Q仕入入庫伝票合計抽出TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q仕入入庫伝票合計抽出)
         Me.Q仕入入庫伝票合計抽出BindingSource.Filter = 伝票番号条件(伝票番号)
@@ -172,53 +152,24 @@ Partial Public Class 仕入入庫伝票
         If T入庫出庫伝票データBindingSource.Current IsNot Nothing Then 仕入調整額TextBox.DataBindings("Text").WriteValue()
     End Sub
 
-    ''' <summary>
-    ''' Draws code | name, with a divider where a code as long as the first item's ends.
-    ''' </summary>
-    Private Sub 二列描画(sender As Object, e As DrawItemEventArgs, 列1 As String, 列2 As String)
-        Dim cmb As ComboBox = DirectCast(sender, ComboBox)
-        Dim myPen As Pen = New Pen(Color.Gray)
-        Dim myBrush As Brush = New SolidBrush(e.ForeColor)
-
-        e.DrawBackground()
-        If e.Index < 0 Then
-            Exit Sub
-        End If
-        Dim drv As DataRowView = DirectCast(cmb.Items(e.Index), DataRowView)
-        e.Graphics.DrawString(Convert.ToString(drv(列1)), e.Font, myBrush, e.Bounds.X, e.Bounds.Y)
-
-        Dim zG As Graphics = cmb.CreateGraphics()
-        Dim siz As SizeF = zG.MeasureString(New String("0"c, Convert.ToString(DirectCast(cmb.Items(0), DataRowView)(列1)).Length), cmb.Font)
-        zG.Dispose()
-
-        Dim split As Single = siz.Width
-        '区切り線を描く
-        e.Graphics.DrawLine(myPen, split, e.Bounds.Top, split, e.Bounds.Bottom)
-        e.Graphics.DrawString(Convert.ToString(drv(列2)), e.Font, myBrush, split, e.Bounds.Y)
-
-        If (e.State And DrawItemState.Selected) <> 0 Then
-            ControlPaint.DrawFocusRectangle(e.Graphics, e.Bounds)
-        End If
-    End Sub
-
     Private Sub 伝票番号ComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 伝票番号ComboBox.DrawItem
-        二列描画(sender, e, "伝票番号", "取引先名")
+        コンボ描画(sender, e, "伝票番号", "取引先名")
     End Sub
 
     Private Sub 仕入先コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 仕入先コードComboBox.DrawItem
-        二列描画(sender, e, "取引先コード", "取引先名")
+        コンボ描画(sender, e, "取引先コード", "取引先名")
     End Sub
 
     Private Sub 仕入担当者コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 仕入担当者コードComboBox.DrawItem
-        二列描画(sender, e, "担当者コード", "担当者名")
+        コンボ描画(sender, e, "担当者コード", "担当者名")
     End Sub
 
     Private Sub 分類コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 分類コードComboBox.DrawItem
-        二列描画(sender, e, "分類コード", "分類名")
+        コンボ描画(sender, e, "分類コード", "分類名")
     End Sub
 
     Private Sub 商品抽出ComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 商品抽出ComboBox.DrawItem
-        二列描画(sender, e, "商品コード", "商品名")
+        コンボ描画(sender, e, "商品コード", "商品名")
     End Sub
 
     Private Sub 新規登録Button2_Click(sender As Object, e As EventArgs) Handles 新規登録Button2.Click
@@ -314,18 +265,6 @@ Partial Public Class 仕入入庫伝票
 
     Private Sub 支払予定日TextBox_Leave(sender As Object, e As EventArgs) Handles 支払予定日TextBox.Leave
         If ActiveControl IsNot MonthCalendar3 Then MonthCalendar3.Visible = False
-    End Sub
-
-    ''' <summary>
-    ''' Writes the picked date into the box and its voucher column, unless the box already holds
-    ''' that date, and hides the calendar.
-    ''' </summary>
-    Private Sub 日付選択(日付TextBox As TextBox, cal As MonthCalendar, 日付 As Date)
-        If Not (IsDate(日付TextBox.Text) AndAlso CDate(日付TextBox.Text) = 日付) Then
-            日付TextBox.Text = 日付.ToString("yyyy/MM/dd")
-            日付TextBox.DataBindings("Text").WriteValue()
-        End If
-        cal.Visible = False
     End Sub
 
     Private Sub MonthCalendar1_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar1.DateSelected

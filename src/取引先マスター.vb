@@ -48,27 +48,6 @@ Partial Public Class 取引先マスター
         DirectCast(txtDest, TextBox).Text &= e.読みがな
     End Sub
 
-    '---------------------------
-    '  コンボボックスの描画 (コード | 名前、名前列がなければ 1 列)
-    '---------------------------
-    Private Sub コンボ描画(cmb As ComboBox, e As DrawItemEventArgs, 列1 As String, Optional 列2 As String = Nothing)
-        e.DrawBackground()
-        If e.Index < 0 Then
-            Exit Sub
-        End If
-        Dim myBrush As Brush = New SolidBrush(e.ForeColor)
-        Dim drv As DataRowView = DirectCast(cmb.Items(e.Index), DataRowView)
-        e.Graphics.DrawString(Convert.ToString(drv(列1)), e.Font, myBrush, e.Bounds.X, e.Bounds.Y)
-        If 列2 IsNot Nothing Then
-            ' 区切り位置は先頭の項目のコードの桁数分の "0" の幅で、どの項目も同じ位置になる
-            Dim 桁 As Integer = Convert.ToString(DirectCast(cmb.Items(0), DataRowView)(列1)).Length
-            Dim split As Single = e.Bounds.X + e.Graphics.MeasureString(New String("0"c, 桁), cmb.Font).Width
-            e.Graphics.DrawLine(Pens.Gray, split, e.Bounds.Top, split, e.Bounds.Bottom)
-            e.Graphics.DrawString(Convert.ToString(drv(列2)), e.Font, myBrush, split, e.Bounds.Y)
-        End If
-        myBrush.Dispose()
-    End Sub
-
     Private Sub 取引先コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 取引先コードComboBox.DrawItem
         コンボ描画(取引先コードComboBox, e, "取引先コード", "取引先名")
     End Sub
@@ -137,10 +116,7 @@ Partial Public Class 取引先マスター
     End Sub
 
     Private Sub MonthCalendar_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar1.DateSelected, MonthCalendar2.DateSelected
-        Dim 日付TextBox As TextBox = If(sender Is MonthCalendar1, 前回締日TextBox, 今回入金日TextBox)
-        日付TextBox.Text = e.Start.ToShortDateString()
-        日付TextBox.DataBindings("Text").WriteValue()
-        DirectCast(sender, MonthCalendar).Visible = False
+        日付選択(If(sender Is MonthCalendar1, 前回締日TextBox, 今回入金日TextBox), DirectCast(sender, MonthCalendar), e.Start)
     End Sub
 
     '---------------------------

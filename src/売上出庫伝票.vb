@@ -32,15 +32,6 @@ Partial Public Class 売上出庫伝票
     End Sub
 
     ''' <summary>
-    ''' An empty box is a null in its number or date column, as FormattingEnabled bindings make it.
-    ''' Mono's bindings ignore FormattingEnabled: without this, an empty date box becomes 0001/01/01
-    ''' (which SQL Server refuses) and an empty number box fails to parse.
-    ''' </summary>
-    Private Sub 空欄をNullにする(sender As Object, e As ConvertEventArgs)
-        If Convert.ToString(e.Value) = "" AndAlso e.DesiredType IsNot GetType(String) Then e.Value = DBNull.Value
-    End Sub
-
-    ''' <summary>
     ''' The code fills these two bound boxes, so their text goes to the row when it differs from it.
     ''' .NET writes every bound box at EndEdit; Mono writes a box only when it is left.
     ''' </summary>
@@ -214,45 +205,20 @@ Partial Public Class 売上出庫伝票
         明細を開く()
     End Sub
 
-    ''' <summary>
-    ''' Draws code | name, with a divider where a code as long as the first item's ends.
-    ''' </summary>
-    Private Sub 二列描画(sender As Object, e As DrawItemEventArgs, 列1 As String, 列2 As String)
-        Dim cmb As ComboBox = DirectCast(sender, ComboBox)
-        Dim myPen As Pen = New Pen(Color.Gray)
-        Dim myBrush As Brush = New SolidBrush(e.ForeColor)
-
-        e.DrawBackground()
-        If e.Index < 0 Then
-            Exit Sub
-        End If
-        Dim drv As DataRowView = DirectCast(cmb.Items(e.Index), DataRowView)
-        e.Graphics.DrawString(Convert.ToString(drv(列1)), e.Font, myBrush, e.Bounds.X, e.Bounds.Y)
-
-        Dim zG As Graphics = cmb.CreateGraphics()
-        Dim siz As SizeF = zG.MeasureString(New String("0"c, Convert.ToString(DirectCast(cmb.Items(0), DataRowView)(列1)).Length), cmb.Font)
-        zG.Dispose()
-
-        Dim split As Single = siz.Width
-        '区切り線を描く
-        e.Graphics.DrawLine(myPen, split, e.Bounds.Top, split, e.Bounds.Bottom)
-        e.Graphics.DrawString(Convert.ToString(drv(列2)), e.Font, myBrush, split, e.Bounds.Y)
-    End Sub
-
     Private Sub 伝票番号ComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 伝票番号ComboBox.DrawItem
-        二列描画(sender, e, "伝票番号", "取引先名")
+        コンボ描画(sender, e, "伝票番号", "取引先名")
     End Sub
 
     Private Sub 取引先コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 取引先コードComboBox.DrawItem
-        二列描画(sender, e, "取引先コード", "取引先名")
+        コンボ描画(sender, e, "取引先コード", "取引先名")
     End Sub
 
     Private Sub 納品先コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 納品先コードComboBox.DrawItem
-        二列描画(sender, e, "取引先コード", "取引先名")
+        コンボ描画(sender, e, "取引先コード", "取引先名")
     End Sub
 
     Private Sub 売上担当者コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 売上担当者コードComboBox.DrawItem
-        二列描画(sender, e, "担当者コード", "担当者名")
+        コンボ描画(sender, e, "担当者コード", "担当者名")
     End Sub
 
     ''' <summary>
@@ -281,15 +247,6 @@ Partial Public Class 売上出庫伝票
 
     Private Sub 入金予定日TextBox_Leave(sender As Object, e As EventArgs) Handles 入金予定日TextBox.Leave
         If ActiveControl IsNot MonthCalendar3 Then MonthCalendar3.Visible = False
-    End Sub
-
-    ''' <summary>
-    ''' Writes the picked date into the box and its voucher column, and hides the calendar.
-    ''' </summary>
-    Private Sub 日付選択(日付TextBox As TextBox, cal As MonthCalendar, 日付 As Date)
-        日付TextBox.Text = 日付.ToString("yyyy/MM/dd")
-        日付TextBox.DataBindings("Text").WriteValue()
-        cal.Visible = False
     End Sub
 
     Private Sub MonthCalendar1_DateSelected(sender As Object, e As DateRangeEventArgs) Handles MonthCalendar1.DateSelected
