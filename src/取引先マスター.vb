@@ -95,6 +95,18 @@ Partial Public Class 取引先マスター
         次月繰越TextBox.Text = Val(今回売掛額TextBox.Text) + Val(調整額TextBox.Text) - Val(今回入金額TextBox.Text)
     End Sub
 
+    ''' <summary>
+    ''' 選んだ支店の支店名と銀行支店コードを取引先の 支店名代入用・銀行支店コード代入用 に入れる。支店名代入用TextBox は
+    ''' 支店名TextBox の上にあるので、支店名は支店コードの横に出る。
+    ''' </summary>
+    Private Sub 支店コードComboBox_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles 支店コードComboBox.SelectionChangeCommitted
+        Dim 支店 As DataRowView = DirectCast(支店コードComboBox.SelectedItem, DataRowView)
+        支店名代入用TextBox.Text = Convert.ToString(支店("支店名"))
+        支店名代入用TextBox.DataBindings("Text").WriteValue()
+        銀行支店コード代入用TextBox.Text = Convert.ToString(支店("銀行コード_支店コード"))
+        銀行支店コード代入用TextBox.DataBindings("Text").WriteValue()
+    End Sub
+
     '---------------------------
     '  日付: 入力中はカレンダーを出し、選んだ日を入れる
     '---------------------------

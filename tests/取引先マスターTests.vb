@@ -60,13 +60,20 @@ Public Class 取引先マスターTests
     End Sub
 
     <Fact>
-    Public Sub 支店コードに入ると選んだ銀行の支店だけが並ぶ()
+    Public Sub 支店コードに入ると選んだ銀行の支店だけが並び選んだ支店の名前が横に出る()
         取引先を用意する()
         Dim f = 開く()
         f.銀行コードComboBox.SelectedIndex = f.銀行コードComboBox.FindStringExact("0005")
         f.支店コードComboBox.Focus()
         Dim 支店 = f.支店コードComboBox.Items.Cast(Of DataRowView)().Select(Function(r) r("支店名")).ToList()
         Assert.Equal({"本店"}, 支店)
+        ' 人が一覧から選んだときと同じく、選んでから SelectionChangeCommitted を起こす
+        f.支店コードComboBox.SelectedIndex = 0
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.支店コードComboBox, {EventArgs.Empty})
+        Assert.Equal("本店", f.支店名代入用TextBox.Text)
+        Dim 取引先 = DirectCast(f.T取引先マスターBindingSource.Current, DataRowView)
+        Assert.Equal("本店", 取引先("支店名代入用"))
+        Assert.Equal("0005001", 取引先("銀行支店コード代入用"))
         f.Close()
     End Sub
 
