@@ -42,6 +42,13 @@ Partial Public Class 取引先マスター
 
         ' 取引先名の入力からフリガナを作る
         IME変換 = New Imecomp(取引先名TextBox, フリガナTextBox, VbStrConv.Katakana)
+
+        ' 空にした数値・日付の欄は Null にする (空欄をNullにする)
+        For Each c As Control In 取引先TabPage.Controls
+            For Each b As Binding In c.DataBindings
+                AddHandler b.Parse, AddressOf 空欄をNullにする
+            Next
+        Next
     End Sub
 
     Private Sub IME変換_Converted(txtSrc As Object, txtDest As Object, e As ConvertedEventArgs) Handles IME変換.Converted

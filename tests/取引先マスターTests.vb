@@ -45,7 +45,7 @@ Public Class 取引先マスターTests
     End Sub
 
     <Fact>
-    Public Sub 今回売掛額と次月繰越は入力した額から計算し直される()
+    Public Sub 今回売掛額と次月繰越は入力した額から計算し直され空にした欄は離れるとNullで0と数える()
         取引先を用意する()
         Dim f = 開く()
         f.前回締日残高TextBox.Text = "1000"
@@ -56,6 +56,12 @@ Public Class 取引先マスターTests
         f.今回入金額TextBox.Text = "300"
         Assert.Equal("1550", f.今回売掛額TextBox.Text)
         Assert.Equal("1240", f.次月繰越TextBox.Text)
+        f.調整額TextBox.Focus()
+        f.調整額TextBox.Text = ""
+        f.今回入金額TextBox.Focus()
+        Assert.Same(f.今回入金額TextBox, f.ActiveControl)
+        Assert.Equal(DBNull.Value, DirectCast(f.T取引先マスターBindingSource.Current, DataRowView)("調整額"))
+        Assert.Equal("1250", f.次月繰越TextBox.Text)
         f.Close()
     End Sub
 
