@@ -93,15 +93,6 @@ Partial Public Class 取引先マスター
         支店コードComboBox.Text = 支店コード
     End Sub
 
-    '---------------------------
-    '  残高: 今回売掛額 = 前回締日残高 + 今回売上額 + 消費税額、次月繰越 = 今回売掛額 + 調整額 - 今回入金額
-    '---------------------------
-    Private Sub 残高_TextChanged(sender As Object, e As EventArgs) Handles 前回締日残高TextBox.TextChanged, 今回売上額TextBox.TextChanged, 消費税TextBox.TextChanged,
-            今回売掛額TextBox.TextChanged, 調整額TextBox.TextChanged, 今回入金額TextBox.TextChanged, 次月繰越TextBox.TextChanged
-        今回売掛額TextBox.Text = Val(前回締日残高TextBox.Text) + Val(今回売上額TextBox.Text) + Val(消費税TextBox.Text)
-        次月繰越TextBox.Text = Val(今回売掛額TextBox.Text) + Val(調整額TextBox.Text) - Val(今回入金額TextBox.Text)
-    End Sub
-
     ''' <summary>
     ''' 選んだ支店の支店名と銀行支店コードを取引先の 支店名代入用・銀行支店コード代入用 に入れる。支店名代入用TextBox は
     ''' 支店名TextBox の上にあるので、支店名は支店コードの横に出る。
@@ -112,6 +103,15 @@ Partial Public Class 取引先マスター
         支店名代入用TextBox.DataBindings("Text").WriteValue()
         銀行支店コード代入用TextBox.Text = Convert.ToString(支店("銀行コード_支店コード"))
         銀行支店コード代入用TextBox.DataBindings("Text").WriteValue()
+    End Sub
+
+    '---------------------------
+    '  残高: 今回売掛額 = 前回締日残高 + 今回売上額 + 消費税額、次月繰越 = 今回売掛額 + 調整額 - 今回入金額
+    '---------------------------
+    Private Sub 残高_TextChanged(sender As Object, e As EventArgs) Handles 前回締日残高TextBox.TextChanged, 今回売上額TextBox.TextChanged, 消費税TextBox.TextChanged,
+            今回売掛額TextBox.TextChanged, 調整額TextBox.TextChanged, 今回入金額TextBox.TextChanged, 次月繰越TextBox.TextChanged
+        今回売掛額TextBox.Text = Val(前回締日残高TextBox.Text) + Val(今回売上額TextBox.Text) + Val(消費税TextBox.Text)
+        次月繰越TextBox.Text = Val(今回売掛額TextBox.Text) + Val(調整額TextBox.Text) - Val(今回入金額TextBox.Text)
     End Sub
 
     '---------------------------
@@ -206,7 +206,7 @@ Partial Public Class 取引先マスター
 
     ''' <summary>
     ''' CSV (銀行コード,銀行名カナ,銀行名[,支店コード,支店名カナ,支店名]) の行を銀行・支店に追加する。
-    ''' まだない銀行だけを追加し、支店の列がある行は支店も追加する。
+    ''' まだない銀行と、支店の列がある行のまだない支店だけを追加する。
     ''' </summary>
     Private Sub インポートButton_Click(sender As Object, e As EventArgs) Handles インポートButton.Click
         Dim dlg As New OpenFileDialog With {.Filter = "CSV ファイル (*.csv)|*.csv|すべてのファイル (*.*)|*.*"}
@@ -228,7 +228,7 @@ Partial Public Class 取引先マスター
                 If 銀行 Is Nothing Then
                     銀行 = .GINKOU.AddGINKOURow(f(0), f(1), f(2))
                 End If
-                If f.Length >= 6 Then
+                If f.Length >= 6 AndAlso Not .SITEN.Any(Function(支店) 支店.銀行コード = f(0) AndAlso 支店.支店コード = f(3)) Then
                     .SITEN.AddSITENRow(銀行, f(3), f(4), f(5))
                 End If
             Next

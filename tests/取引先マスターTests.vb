@@ -135,26 +135,28 @@ Public Class 取引先マスターTests
     End Sub
 
     <Fact>
-    Public Sub インポートはファイルの銀行と支店を加える()
+    Public Sub インポートはファイルの銀行と支店を加え二度目はもうある支店を飛ばす()
         取引先を用意する()
         Dim f = 開く()
         Dim ファイル = IO.Path.Combine(IO.Path.GetTempPath(), "銀行支店.csv")
         IO.File.WriteAllLines(ファイル, {"銀行コード,銀行名カナ,銀行名,支店コード,支店名カナ,支店名", "0005,ミツビシ,三菱UFJ銀行,002,ニ,二支店", "0009,ミツイ,三井住友銀行,001,ホ,本店"}, Text.Encoding.Default)
         f.取引先マスターTabControl.SelectedTab = f.銀行TabPage
-        ' 開いたファイルダイアログのファイル名の欄にファイルを入れて開く
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(g) g.Modal)
-                               If d Is Nothing Then Exit Sub
-                               t.Stop()
-                               d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ファイル
-                               CType(d.AcceptButton, Button).PerformClick()
-                           End Sub
-        t.Start()
-        f.インポートButton.PerformClick()
-        Assert.Equal(3, CInt(Sql("SELECT COUNT(*) FROM GINKOU")))
+        For 回 = 1 To 2
+            ' 開いたファイルダイアログのファイル名の欄にファイルを入れて開く
+            Dim t As New Timer With {.Interval = 50}
+            AddHandler t.Tick, Sub()
+                                   Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(g) g.Modal)
+                                   If d Is Nothing Then Exit Sub
+                                   t.Stop()
+                                   d.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ファイル
+                                   CType(d.AcceptButton, Button).PerformClick()
+                               End Sub
+            t.Start()
+            f.インポートButton.PerformClick()
+            Assert.Equal(3, CInt(Sql("SELECT COUNT(*) FROM GINKOU")))
+            Assert.Equal(5, CInt(Sql("SELECT COUNT(*) FROM SITEN")))
+        Next
         Assert.Equal("三井住友銀行", Sql("SELECT 銀行名 FROM GINKOU WHERE 銀行コード = @p0", "0009"))
-        Assert.Equal(5, CInt(Sql("SELECT COUNT(*) FROM SITEN")))
         Assert.Equal("二支店", Sql("SELECT 支店名 FROM SITEN WHERE 銀行コード = @p0 AND 支店コード = @p1", "0005", "002"))
         Assert.Equal(3, f.GINKOUコンボボックスDataGridView.Rows.Count)
         f.Close()
