@@ -38,9 +38,9 @@ Partial Public Class 取引先マスター
         End Sub
 
         Partial Private Class MsgListner
-            ' 既定の文字セット (Ansi) なので ImmGetCompositionStringA が呼ばれる
+            ' Declare は名前のとおりに結び付く。imm32.dll にあるのは ImmGetCompositionStringA/W なので、バイト列で受け取る A を名指しする
             Private Declare Function ImmGetContext Lib "imm32.dll" (ByVal hWnd As Integer) As Integer
-            Private Declare Function ImmGetCompositionString Lib "imm32.dll" (ByVal hIMC As Integer, ByVal dw As Integer, ByRef lpBuf As Byte, ByVal dwLen As Integer) As Integer
+            Private Declare Function ImmGetCompositionString Lib "imm32.dll" Alias "ImmGetCompositionStringA" (ByVal hIMC As Integer, ByVal dw As Integer, ByRef lpBuf As Byte, ByVal dwLen As Integer) As Integer
             Private Declare Function ImmReleaseContext Lib "imm32.dll" (ByVal hWnd As Integer, ByVal hIMC As Integer) As Integer
             Private Declare Function ImmGetOpenStatus Lib "imm32.dll" (ByVal hIMC As Integer) As Integer
         End Class
