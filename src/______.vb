@@ -46,6 +46,18 @@ Public Class 仕入入庫明細
     End Sub
 
     Private Sub メニューButton_Click(sender As Object, e As EventArgs) Handles メニューButton.Click
+        ' メッセージボックス「処理を中止します。よろしいですか」で確認
+        If MsgBox("　　処理を中止します。よろしいですか？", MsgBoxStyle.YesNo + MsgBoxStyle.DefaultButton2) = MsgBoxResult.No Then
+            Exit Sub
+        End If
+        Me.Cursor = Cursors.WaitCursor
 
+        '開いているフォームをすべて閉じる
+        For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
+            Dim f As Form = Application.OpenForms.Item(i)
+            f.Close()
+        Next
+        Application.Exit()
+        Me.Cursor = Cursors.Default
     End Sub
 End Class

@@ -156,12 +156,12 @@ Public Class 仕入割戻明細累積
 
         Me.Cursor = System.Windows.Forms.Cursors.WaitCursor  'カーソルを砂時計にする
 
-        ' This counts down to 1, so index 0, the first opened form, is not closed by this loop.
-        For Ctr = (Application.OpenForms.Count - 1) To 1 Step -1     '開いているフォームをすべて閉じる
+        ' This counts down to 0, so index 0, the first opened form, is closed by this loop too.
+        For Ctr = (Application.OpenForms.Count - 1) To 0 Step -1     '開いているフォームをすべて閉じる
             Dim frm As Form = Application.OpenForms(Ctr)
             frm.Close()
-            Application.Exit()         '↑によりMainFormも閉じられるのでアプリケーションを完全終了。
         Next
+        Application.Exit()         '↑によりMainFormも閉じられるのでアプリケーションを完全終了。
         Me.Cursor = System.Windows.Forms.Cursors.Default   'カーソルを元に戻す
     End Sub
 

@@ -193,14 +193,14 @@ Public Class 売上値引明細当期
         End If
         Me.Cursor = Cursors.WaitCursor
 
-        '開いているフォームを閉じる (Form1を除く)
-        For i As Integer = Application.OpenForms.Count - 1 To 1 Step -1
+        '開いているフォームをすべて閉じる
+        For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
             ' Forms are closed from the highest index down so the indices still to visit stay
-            ' valid. Index 0 is never closed here.
+            ' valid.
             Dim f As Form = Application.OpenForms.Item(i)
             f.Close()
-            Application.Exit()
         Next
+        Application.Exit()
         Me.Cursor = Cursors.Default
     End Sub
 

@@ -117,12 +117,12 @@ Public Class 売上値引明細累積
         Else
             Cursor = Cursors.WaitCursor
             ' Steps backward because Close removes each form from OpenForms and shifts later
-            ' indexes; index 0 is never closed by this loop.
-            For index = Application.OpenForms.Count - 1 To 1 Step -1
+            ' indexes.
+            For index = Application.OpenForms.Count - 1 To 0 Step -1
                 Dim item As Form = Application.OpenForms(index)
                 item.Close()
-                Application.Exit()
             Next
+            Application.Exit()
             Cursor = Cursors.Default
         End If
     End Sub

@@ -179,13 +179,12 @@ Public Class 仕入割戻明細当期
         Dim i As Integer
 
         '開いているフォームの数
-        For i = Application.OpenForms.Count - 1 To 1 Step -1
-            ' Closing runs backwards because closed forms leave OpenForms, and index 0 is never
-            ' closed here.
+        For i = Application.OpenForms.Count - 1 To 0 Step -1
+            ' Closing runs backwards because closed forms leave OpenForms.
             Dim f As Form = Application.OpenForms(i)
             f.Close()
-            Application.Exit()
         Next i
+        Application.Exit()
 
         Me.Cursor = Cursors.Default		'カーソルを元に戻す
     End Sub

@@ -299,12 +299,12 @@ Partial Public Class 売上出庫伝票
         End If
         Me.Cursor = Cursors.WaitCursor
 
-        '開いているフォームを閉じる (Form1を除く)
-        For i As Integer = Application.OpenForms.Count - 1 To 1 Step -1
+        '開いているフォームをすべて閉じる
+        For i As Integer = Application.OpenForms.Count - 1 To 0 Step -1
             Dim f As Form = Application.OpenForms.Item(i)
             f.Close()
-            Application.Exit()
         Next
+        Application.Exit()
         Me.Cursor = Cursors.Default
     End Sub
 

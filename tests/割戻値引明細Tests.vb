@@ -160,17 +160,29 @@ Public Class 割戻値引明細Tests
     End Sub
 
     <Fact>
-    Public Sub メニューはいいえで何もせずはいで他の画面を閉じて終える()
+    Public Sub 終了はいいえで画面を残しはいで一つだけの画面も開いている画面をすべて閉じる()
         伝票を用意する()
+        For Each 画面 As Form In New Form() {New 仕入割戻明細当期(), New 仕入割戻明細累積(), New 売上値引明細当期(), New 売上値引明細累積(), New 仕入入庫明細(), New 売上出庫明細(), New 売上出庫伝票()}
+            ' プログラムがこの画面で始まったときと同じく、開いている画面はこれだけ
+            画面.Show()
+            Dim 終了 = DirectCast(画面.Controls.Find("メニューButton", True)(0), Button)
+            Assert.Contains("処理を中止します", AnswerMessageBox(DialogResult.No, AddressOf 終了.PerformClick))
+            Assert.False(画面.IsDisposed)
+            AnswerMessageBox(DialogResult.Yes, AddressOf 終了.PerformClick)
+            Assert.True(画面.IsDisposed)
+            Assert.Empty(Application.OpenForms) ' 開いている画面がなくなったのでプログラムの開始 (Program.Main) も終わる
+            Application.DoEvents() ' Application.Exit が送った終了のメッセージを、次のメッセージボックスに届く前に捨てる
+        Next
+
+        ' 他の画面も開いているとき
         Dim f As New 売上値引明細累積()
         f.Show()
         Dim g As New 仕入割戻明細累積()
         g.Show()
-        Assert.Contains("処理を中止します", AnswerMessageBox(DialogResult.No, AddressOf g.メニューButton.PerformClick))
-        Assert.False(g.IsDisposed)
+        Dim h As New 売上値引明細当期()
+        h.Show()
         AnswerMessageBox(DialogResult.Yes, AddressOf g.メニューButton.PerformClick)
-        Assert.True(g.IsDisposed)
-        Assert.True(f.IsDisposed)
-        Application.DoEvents() ' Application.Exit が送った終了のメッセージを、次のテストのメッセージボックスに届く前に捨てる
+        Assert.True(f.IsDisposed AndAlso g.IsDisposed AndAlso h.IsDisposed)
+        Application.DoEvents()
     End Sub
 End Class
