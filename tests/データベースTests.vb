@@ -16,15 +16,19 @@ Public Class データベースTests
     <Fact>
     Public Sub UpdateAllは途中の失敗で全部を取り消す()
         FreshDatabase()
-        Sql("INSERT INTO GINKOU (銀行コード, 銀行名カナ, 銀行名) VALUES (@p0, @p1, @p2)", "0001", "ミズホ", "みずほ銀行")
-        Sql("INSERT INTO SITEN (銀行コード, 支店コード, 支店名カナ, 支店名) VALUES (@p0, @p1, @p2, @p3)", "0001", "100", "ホンテン", "本店")
+        Sql("INSERT INTO T入庫出庫伝票データ (伝票番号) VALUES (@p0)", "S0001")
+        Sql("INSERT INTO T入庫出庫明細データ (伝票番号, 入庫数量, 入庫チェック, 出庫チェック) VALUES (@p0, @p1, @p2, @p2)", "S0001", 1, False)
         Dim ds As New __VisualBasic汎用売上帳_SQLDataSet()
-        ds.GINKOU.AddGINKOURow("0002", "リソナ", "りそな銀行")
-        ds.SITEN.AddSITENRow(ds.GINKOU(0), "100", "ホンテン", "本店")
-        ds.SITEN.AddSITENRow(ds.GINKOU(0), "100", "ホンテン", "本店")
-        Dim manager As New TableAdapterManager With {.GINKOUTableAdapter = New GINKOUTableAdapter(), .SITENTableAdapter = New SITENTableAdapter()}
-        Assert.Throws(Of SqlClient.SqlException)(Sub() manager.UpdateAll(ds))
-        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM GINKOU")))
-        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM SITEN")))
+        Dim manager As New TableAdapterManager With {.T入庫出庫伝票データTableAdapter = New T入庫出庫伝票データTableAdapter(), .T入庫出庫明細データTableAdapter = New T入庫出庫明細データTableAdapter()}
+        manager.T入庫出庫伝票データTableAdapter.Fill(ds.T入庫出庫伝票データ)
+        manager.T入庫出庫明細データTableAdapter.Fill(ds.T入庫出庫明細データ)
+        Dim 伝票 = ds.T入庫出庫伝票データ.NewT入庫出庫伝票データRow()
+        伝票.伝票番号 = "S0002"
+        ds.T入庫出庫伝票データ.AddT入庫出庫伝票データRow(伝票)
+        ds.T入庫出庫明細データ(0).入庫数量 = 2
+        ' 新しい伝票は書かれた後、他から変えられた明細の更新で失敗する
+        Sql("UPDATE T入庫出庫明細データ SET 入庫数量 = @p0", 3)
+        Assert.Throws(Of DBConcurrencyException)(Sub() manager.UpdateAll(ds))
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM T入庫出庫伝票データ")))
     End Sub
 End Class

@@ -9904,54 +9904,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
                 If (Not (Me._connection) Is Nothing) Then
                     Return Me._connection
                 End If
-                If ((Not (Me._Tテーブル名TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._Tテーブル名TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._Tテーブル名TableAdapter.Connection
-                End If
-                If ((Not (Me._T口座種別TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T口座種別TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T口座種別TableAdapter.Connection
-                End If
-                If ((Not (Me._T消費税率マスターTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T消費税率マスターTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T消費税率マスターTableAdapter.Connection
-                End If
-                If ((Not (Me._GINKOUTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._GINKOUTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._GINKOUTableAdapter.Connection
-                End If
-                If ((Not (Me._SITENTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._SITENTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._SITENTableAdapter.Connection
-                End If
-                If ((Not (Me._T掛け率マスターTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T掛け率マスターTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T掛け率マスターTableAdapter.Connection
-                End If
-                If ((Not (Me._T商品マスターTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T商品マスターTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T商品マスターTableAdapter.Connection
-                End If
-                If ((Not (Me._T抽出TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T抽出TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T抽出TableAdapter.Connection
-                End If
-                If ((Not (Me._T通信文TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T通信文TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T通信文TableAdapter.Connection
-                End If
-                If ((Not (Me._T担当者マスターTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T担当者マスターTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T担当者マスターTableAdapter.Connection
-                End If
-                If ((Not (Me._T部署マスターTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T部署マスターTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T部署マスターTableAdapter.Connection
-                End If
-                If ((Not (Me._T分類マスターTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T分類マスターTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T分類マスターTableAdapter.Connection
-                End If
                 If ((Not (Me._T入庫出庫伝票データTableAdapter) Is Nothing)  _
                             AndAlso (Not (Me._T入庫出庫伝票データTableAdapter.Connection) Is Nothing)) Then
                     Return Me._T入庫出庫伝票データTableAdapter.Connection
@@ -9959,38 +9911,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
                 If ((Not (Me._T入庫出庫明細データTableAdapter) Is Nothing)  _
                             AndAlso (Not (Me._T入庫出庫明細データTableAdapter.Connection) Is Nothing)) Then
                     Return Me._T入庫出庫明細データTableAdapter.Connection
-                End If
-                If ((Not (Me._T会社情報TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T会社情報TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T会社情報TableAdapter.Connection
-                End If
-                If ((Not (Me._T取引先期間抽出TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T取引先期間抽出TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T取引先期間抽出TableAdapter.Connection
-                End If
-                If ((Not (Me._T取引先マスターTableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T取引先マスターTableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T取引先マスターTableAdapter.Connection
-                End If
-                If ((Not (Me._T締日TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T締日TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T締日TableAdapter.Connection
-                End If
-                If ((Not (Me._T入金日TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T入金日TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T入金日TableAdapter.Connection
-                End If
-                If ((Not (Me._T分類抽出TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T分類抽出TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T分類抽出TableAdapter.Connection
-                End If
-                If ((Not (Me._T期間抽出TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T期間抽出TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T期間抽出TableAdapter.Connection
-                End If
-                If ((Not (Me._T請求書抽出TableAdapter) Is Nothing)  _
-                            AndAlso (Not (Me._T請求書抽出TableAdapter.Connection) Is Nothing)) Then
-                    Return Me._T請求書抽出TableAdapter.Connection
                 End If
                 Return Nothing
             End Get
@@ -10082,33 +10002,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Function UpdateUpdatedRows(ByVal dataSet As __VisualBasic汎用売上帳_SQLDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow), ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
-            If (Not (Me._GINKOUTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.GINKOU.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._GINKOUTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T部署マスターTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T部署マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T部署マスターTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T分類マスターTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T分類マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T分類マスターTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
             If (Not (Me._T入庫出庫伝票データTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T入庫出庫伝票データ.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
                 updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
@@ -10118,165 +10011,12 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
                     allChangedRows.AddRange(updatedRows)
                 End If
             End If
-            If (Not (Me._Tテーブル名TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.Tテーブル名.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._Tテーブル名TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T口座種別TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T口座種別.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T口座種別TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T消費税率マスターTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T消費税率マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T消費税率マスターTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._SITENTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.SITEN.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._SITENTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T掛け率マスターTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T掛け率マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T掛け率マスターTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T商品マスターTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T商品マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T商品マスターTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T抽出TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T抽出TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T通信文TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T通信文.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T通信文TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T担当者マスターTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T担当者マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T担当者マスターTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
             If (Not (Me._T入庫出庫明細データTableAdapter) Is Nothing) Then
                 Dim updatedRows() As Global.System.Data.DataRow = dataSet.T入庫出庫明細データ.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
                 updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
                 If ((Not (updatedRows) Is Nothing)  _
                             AndAlso (0 < updatedRows.Length)) Then
                     result = (result + Me._T入庫出庫明細データTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T会社情報TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T会社情報.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T会社情報TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T取引先期間抽出TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T取引先期間抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T取引先期間抽出TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T取引先マスターTableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T取引先マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T取引先マスターTableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T締日TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T締日.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T締日TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T入金日TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T入金日.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T入金日TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T分類抽出TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T分類抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T分類抽出TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T期間抽出TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T期間抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T期間抽出TableAdapter.Update(updatedRows))
-                    allChangedRows.AddRange(updatedRows)
-                End If
-            End If
-            If (Not (Me._T請求書抽出TableAdapter) Is Nothing) Then
-                Dim updatedRows() As Global.System.Data.DataRow = dataSet.T請求書抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
-                updatedRows = Me.GetRealUpdatedRows(updatedRows, allAddedRows)
-                If ((Not (updatedRows) Is Nothing)  _
-                            AndAlso (0 < updatedRows.Length)) Then
-                    result = (result + Me._T請求書抽出TableAdapter.Update(updatedRows))
                     allChangedRows.AddRange(updatedRows)
                 End If
             End If
@@ -10290,30 +10030,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Function UpdateInsertedRows(ByVal dataSet As __VisualBasic汎用売上帳_SQLDataSet, ByVal allAddedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
-            If (Not (Me._GINKOUTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.GINKOU.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._GINKOUTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T部署マスターTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T部署マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T部署マスターTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T分類マスターTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T分類マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T分類マスターTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
             If (Not (Me._T入庫出庫伝票データTableAdapter) Is Nothing) Then
                 Dim addedRows() As Global.System.Data.DataRow = dataSet.T入庫出庫伝票データ.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
                 If ((Not (addedRows) Is Nothing)  _
@@ -10322,147 +10038,11 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
                     allAddedRows.AddRange(addedRows)
                 End If
             End If
-            If (Not (Me._Tテーブル名TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.Tテーブル名.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._Tテーブル名TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T口座種別TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T口座種別.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T口座種別TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T消費税率マスターTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T消費税率マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T消費税率マスターTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._SITENTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.SITEN.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._SITENTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T掛け率マスターTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T掛け率マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T掛け率マスターTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T商品マスターTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T商品マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T商品マスターTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T抽出TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T抽出TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T通信文TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T通信文.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T通信文TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T担当者マスターTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T担当者マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T担当者マスターTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
             If (Not (Me._T入庫出庫明細データTableAdapter) Is Nothing) Then
                 Dim addedRows() As Global.System.Data.DataRow = dataSet.T入庫出庫明細データ.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
                 If ((Not (addedRows) Is Nothing)  _
                             AndAlso (0 < addedRows.Length)) Then
                     result = (result + Me._T入庫出庫明細データTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T会社情報TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T会社情報.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T会社情報TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T取引先期間抽出TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T取引先期間抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T取引先期間抽出TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T取引先マスターTableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T取引先マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T取引先マスターTableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T締日TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T締日.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T締日TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T入金日TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T入金日.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T入金日TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T分類抽出TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T分類抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T分類抽出TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T期間抽出TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T期間抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T期間抽出TableAdapter.Update(addedRows))
-                    allAddedRows.AddRange(addedRows)
-                End If
-            End If
-            If (Not (Me._T請求書抽出TableAdapter) Is Nothing) Then
-                Dim addedRows() As Global.System.Data.DataRow = dataSet.T請求書抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
-                If ((Not (addedRows) Is Nothing)  _
-                            AndAlso (0 < addedRows.Length)) Then
-                    result = (result + Me._T請求書抽出TableAdapter.Update(addedRows))
                     allAddedRows.AddRange(addedRows)
                 End If
             End If
@@ -10476,70 +10056,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Private Function UpdateDeletedRows(ByVal dataSet As __VisualBasic汎用売上帳_SQLDataSet, ByVal allChangedRows As Global.System.Collections.Generic.List(Of Global.System.Data.DataRow)) As Integer
             Dim result As Integer = 0
-            If (Not (Me._T請求書抽出TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T請求書抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T請求書抽出TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T期間抽出TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T期間抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T期間抽出TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T分類抽出TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T分類抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T分類抽出TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T入金日TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T入金日.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T入金日TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T締日TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T締日.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T締日TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T取引先マスターTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T取引先マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T取引先マスターTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T取引先期間抽出TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T取引先期間抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T取引先期間抽出TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T会社情報TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T会社情報.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T会社情報TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
             If (Not (Me._T入庫出庫明細データTableAdapter) Is Nothing) Then
                 Dim deletedRows() As Global.System.Data.DataRow = dataSet.T入庫出庫明細データ.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
                 If ((Not (deletedRows) Is Nothing)  _
@@ -10548,107 +10064,11 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
                     allChangedRows.AddRange(deletedRows)
                 End If
             End If
-            If (Not (Me._T担当者マスターTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T担当者マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T担当者マスターTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T通信文TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T通信文.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T通信文TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T抽出TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T抽出.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T抽出TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T商品マスターTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T商品マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T商品マスターTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T掛け率マスターTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T掛け率マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T掛け率マスターTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._SITENTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.SITEN.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._SITENTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T消費税率マスターTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T消費税率マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T消費税率マスターTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T口座種別TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T口座種別.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T口座種別TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._Tテーブル名TableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.Tテーブル名.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._Tテーブル名TableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
             If (Not (Me._T入庫出庫伝票データTableAdapter) Is Nothing) Then
                 Dim deletedRows() As Global.System.Data.DataRow = dataSet.T入庫出庫伝票データ.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
                 If ((Not (deletedRows) Is Nothing)  _
                             AndAlso (0 < deletedRows.Length)) Then
                     result = (result + Me._T入庫出庫伝票データTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T分類マスターTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T分類マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T分類マスターTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._T部署マスターTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.T部署マスター.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._T部署マスターTableAdapter.Update(deletedRows))
-                    allChangedRows.AddRange(deletedRows)
-                End If
-            End If
-            If (Not (Me._GINKOUTableAdapter) Is Nothing) Then
-                Dim deletedRows() As Global.System.Data.DataRow = dataSet.GINKOU.[Select](Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
-                If ((Not (deletedRows) Is Nothing)  _
-                            AndAlso (0 < deletedRows.Length)) Then
-                    result = (result + Me._GINKOUTableAdapter.Update(deletedRows))
                     allChangedRows.AddRange(deletedRows)
                 End If
             End If
@@ -10693,66 +10113,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
             If (dataSet.HasChanges = false) Then
                 Return 0
             End If
-            If ((Not (Me._Tテーブル名TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._Tテーブル名TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T口座種別TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T口座種別TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T消費税率マスターTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T消費税率マスターTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._GINKOUTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._GINKOUTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._SITENTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._SITENTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T掛け率マスターTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T掛け率マスターTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T商品マスターTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T商品マスターTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T抽出TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T抽出TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T通信文TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T通信文TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T担当者マスターTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T担当者マスターTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T部署マスターTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T部署マスターTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T分類マスターTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T分類マスターTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
             If ((Not (Me._T入庫出庫伝票データTableAdapter) Is Nothing)  _
                         AndAlso (Me.MatchTableAdapterConnection(Me._T入庫出庫伝票データTableAdapter.Connection) = false)) Then
                 Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
@@ -10760,46 +10120,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
             End If
             If ((Not (Me._T入庫出庫明細データTableAdapter) Is Nothing)  _
                         AndAlso (Me.MatchTableAdapterConnection(Me._T入庫出庫明細データTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T会社情報TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T会社情報TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T取引先期間抽出TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T取引先期間抽出TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T取引先マスターTableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T取引先マスターTableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T締日TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T締日TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T入金日TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T入金日TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T分類抽出TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T分類抽出TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T期間抽出TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T期間抽出TableAdapter.Connection) = false)) Then
-                Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
-                        "tring.")
-            End If
-            If ((Not (Me._T請求書抽出TableAdapter) Is Nothing)  _
-                        AndAlso (Me.MatchTableAdapterConnection(Me._T請求書抽出TableAdapter.Connection) = false)) Then
                 Throw New Global.System.ArgumentException("All TableAdapters managed by a TableAdapterManager must use the same connection s"& _ 
                         "tring.")
             End If
@@ -10835,114 +10155,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
             Try 
                 '---- Prepare for update -----------
                 '
-                If (Not (Me._Tテーブル名TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._Tテーブル名TableAdapter, Me._Tテーブル名TableAdapter.Connection)
-                    Me._Tテーブル名TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._Tテーブル名TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._Tテーブル名TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._Tテーブル名TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._Tテーブル名TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T口座種別TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T口座種別TableAdapter, Me._T口座種別TableAdapter.Connection)
-                    Me._T口座種別TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T口座種別TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T口座種別TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T口座種別TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T口座種別TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T消費税率マスターTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T消費税率マスターTableAdapter, Me._T消費税率マスターTableAdapter.Connection)
-                    Me._T消費税率マスターTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T消費税率マスターTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T消費税率マスターTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T消費税率マスターTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T消費税率マスターTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._GINKOUTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._GINKOUTableAdapter, Me._GINKOUTableAdapter.Connection)
-                    Me._GINKOUTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._GINKOUTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._GINKOUTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._GINKOUTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._GINKOUTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._SITENTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._SITENTableAdapter, Me._SITENTableAdapter.Connection)
-                    Me._SITENTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._SITENTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._SITENTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._SITENTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._SITENTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T掛け率マスターTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T掛け率マスターTableAdapter, Me._T掛け率マスターTableAdapter.Connection)
-                    Me._T掛け率マスターTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T掛け率マスターTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T掛け率マスターTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T掛け率マスターTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T掛け率マスターTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T商品マスターTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T商品マスターTableAdapter, Me._T商品マスターTableAdapter.Connection)
-                    Me._T商品マスターTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T商品マスターTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T商品マスターTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T商品マスターTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T商品マスターTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T抽出TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T抽出TableAdapter, Me._T抽出TableAdapter.Connection)
-                    Me._T抽出TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T抽出TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T抽出TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T抽出TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T抽出TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T通信文TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T通信文TableAdapter, Me._T通信文TableAdapter.Connection)
-                    Me._T通信文TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T通信文TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T通信文TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T通信文TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T通信文TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T担当者マスターTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T担当者マスターTableAdapter, Me._T担当者マスターTableAdapter.Connection)
-                    Me._T担当者マスターTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T担当者マスターTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T担当者マスターTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T担当者マスターTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T担当者マスターTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T部署マスターTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T部署マスターTableAdapter, Me._T部署マスターTableAdapter.Connection)
-                    Me._T部署マスターTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T部署マスターTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T部署マスターTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T部署マスターTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T部署マスターTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T分類マスターTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T分類マスターTableAdapter, Me._T分類マスターTableAdapter.Connection)
-                    Me._T分類マスターTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T分類マスターTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T分類マスターTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T分類マスターTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T分類マスターTableAdapter.Adapter)
-                    End If
-                End If
                 If (Not (Me._T入庫出庫伝票データTableAdapter) Is Nothing) Then
                     revertConnections.Add(Me._T入庫出庫伝票データTableAdapter, Me._T入庫出庫伝票データTableAdapter.Connection)
                     Me._T入庫出庫伝票データTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
@@ -10959,78 +10171,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
                     If Me._T入庫出庫明細データTableAdapter.Adapter.AcceptChangesDuringUpdate Then
                         Me._T入庫出庫明細データTableAdapter.Adapter.AcceptChangesDuringUpdate = false
                         adaptersWithAcceptChangesDuringUpdate.Add(Me._T入庫出庫明細データTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T会社情報TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T会社情報TableAdapter, Me._T会社情報TableAdapter.Connection)
-                    Me._T会社情報TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T会社情報TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T会社情報TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T会社情報TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T会社情報TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T取引先期間抽出TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T取引先期間抽出TableAdapter, Me._T取引先期間抽出TableAdapter.Connection)
-                    Me._T取引先期間抽出TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T取引先期間抽出TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T取引先期間抽出TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T取引先期間抽出TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T取引先期間抽出TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T取引先マスターTableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T取引先マスターTableAdapter, Me._T取引先マスターTableAdapter.Connection)
-                    Me._T取引先マスターTableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T取引先マスターTableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T取引先マスターTableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T取引先マスターTableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T取引先マスターTableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T締日TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T締日TableAdapter, Me._T締日TableAdapter.Connection)
-                    Me._T締日TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T締日TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T締日TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T締日TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T締日TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T入金日TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T入金日TableAdapter, Me._T入金日TableAdapter.Connection)
-                    Me._T入金日TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T入金日TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T入金日TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T入金日TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T入金日TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T分類抽出TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T分類抽出TableAdapter, Me._T分類抽出TableAdapter.Connection)
-                    Me._T分類抽出TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T分類抽出TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T分類抽出TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T分類抽出TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T分類抽出TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T期間抽出TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T期間抽出TableAdapter, Me._T期間抽出TableAdapter.Connection)
-                    Me._T期間抽出TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T期間抽出TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T期間抽出TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T期間抽出TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T期間抽出TableAdapter.Adapter)
-                    End If
-                End If
-                If (Not (Me._T請求書抽出TableAdapter) Is Nothing) Then
-                    revertConnections.Add(Me._T請求書抽出TableAdapter, Me._T請求書抽出TableAdapter.Connection)
-                    Me._T請求書抽出TableAdapter.Connection = CType(workConnection,Global.System.Data.SqlClient.SqlConnection)
-                    Me._T請求書抽出TableAdapter.Transaction = CType(workTransaction,Global.System.Data.SqlClient.SqlTransaction)
-                    If Me._T請求書抽出TableAdapter.Adapter.AcceptChangesDuringUpdate Then
-                        Me._T請求書抽出TableAdapter.Adapter.AcceptChangesDuringUpdate = false
-                        adaptersWithAcceptChangesDuringUpdate.Add(Me._T請求書抽出TableAdapter.Adapter)
                     End If
                 End If
                 '
@@ -11093,54 +10233,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
                 If workConnOpened Then
                     workConnection.Close
                 End If
-                If (Not (Me._Tテーブル名TableAdapter) Is Nothing) Then
-                    Me._Tテーブル名TableAdapter.Connection = CType(revertConnections(Me._Tテーブル名TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._Tテーブル名TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T口座種別TableAdapter) Is Nothing) Then
-                    Me._T口座種別TableAdapter.Connection = CType(revertConnections(Me._T口座種別TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T口座種別TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T消費税率マスターTableAdapter) Is Nothing) Then
-                    Me._T消費税率マスターTableAdapter.Connection = CType(revertConnections(Me._T消費税率マスターTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T消費税率マスターTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._GINKOUTableAdapter) Is Nothing) Then
-                    Me._GINKOUTableAdapter.Connection = CType(revertConnections(Me._GINKOUTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._GINKOUTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._SITENTableAdapter) Is Nothing) Then
-                    Me._SITENTableAdapter.Connection = CType(revertConnections(Me._SITENTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._SITENTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T掛け率マスターTableAdapter) Is Nothing) Then
-                    Me._T掛け率マスターTableAdapter.Connection = CType(revertConnections(Me._T掛け率マスターTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T掛け率マスターTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T商品マスターTableAdapter) Is Nothing) Then
-                    Me._T商品マスターTableAdapter.Connection = CType(revertConnections(Me._T商品マスターTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T商品マスターTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T抽出TableAdapter) Is Nothing) Then
-                    Me._T抽出TableAdapter.Connection = CType(revertConnections(Me._T抽出TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T抽出TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T通信文TableAdapter) Is Nothing) Then
-                    Me._T通信文TableAdapter.Connection = CType(revertConnections(Me._T通信文TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T通信文TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T担当者マスターTableAdapter) Is Nothing) Then
-                    Me._T担当者マスターTableAdapter.Connection = CType(revertConnections(Me._T担当者マスターTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T担当者マスターTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T部署マスターTableAdapter) Is Nothing) Then
-                    Me._T部署マスターTableAdapter.Connection = CType(revertConnections(Me._T部署マスターTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T部署マスターTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T分類マスターTableAdapter) Is Nothing) Then
-                    Me._T分類マスターTableAdapter.Connection = CType(revertConnections(Me._T分類マスターTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T分類マスターTableAdapter.Transaction = Nothing
-                End If
                 If (Not (Me._T入庫出庫伝票データTableAdapter) Is Nothing) Then
                     Me._T入庫出庫伝票データTableAdapter.Connection = CType(revertConnections(Me._T入庫出庫伝票データTableAdapter),Global.System.Data.SqlClient.SqlConnection)
                     Me._T入庫出庫伝票データTableAdapter.Transaction = Nothing
@@ -11148,38 +10240,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
                 If (Not (Me._T入庫出庫明細データTableAdapter) Is Nothing) Then
                     Me._T入庫出庫明細データTableAdapter.Connection = CType(revertConnections(Me._T入庫出庫明細データTableAdapter),Global.System.Data.SqlClient.SqlConnection)
                     Me._T入庫出庫明細データTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T会社情報TableAdapter) Is Nothing) Then
-                    Me._T会社情報TableAdapter.Connection = CType(revertConnections(Me._T会社情報TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T会社情報TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T取引先期間抽出TableAdapter) Is Nothing) Then
-                    Me._T取引先期間抽出TableAdapter.Connection = CType(revertConnections(Me._T取引先期間抽出TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T取引先期間抽出TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T取引先マスターTableAdapter) Is Nothing) Then
-                    Me._T取引先マスターTableAdapter.Connection = CType(revertConnections(Me._T取引先マスターTableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T取引先マスターTableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T締日TableAdapter) Is Nothing) Then
-                    Me._T締日TableAdapter.Connection = CType(revertConnections(Me._T締日TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T締日TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T入金日TableAdapter) Is Nothing) Then
-                    Me._T入金日TableAdapter.Connection = CType(revertConnections(Me._T入金日TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T入金日TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T分類抽出TableAdapter) Is Nothing) Then
-                    Me._T分類抽出TableAdapter.Connection = CType(revertConnections(Me._T分類抽出TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T分類抽出TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T期間抽出TableAdapter) Is Nothing) Then
-                    Me._T期間抽出TableAdapter.Connection = CType(revertConnections(Me._T期間抽出TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T期間抽出TableAdapter.Transaction = Nothing
-                End If
-                If (Not (Me._T請求書抽出TableAdapter) Is Nothing) Then
-                    Me._T請求書抽出TableAdapter.Connection = CType(revertConnections(Me._T請求書抽出TableAdapter),Global.System.Data.SqlClient.SqlConnection)
-                    Me._T請求書抽出TableAdapter.Transaction = Nothing
                 End If
                 If (0 < adaptersWithAcceptChangesDuringUpdate.Count) Then
                     Dim adapters((adaptersWithAcceptChangesDuringUpdate.Count) - 1) As Global.System.Data.Common.DataAdapter
