@@ -9919,82 +9919,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
             End Set
         End Property
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property TableAdapterInstanceCount() As Integer
-            Get
-                Dim count As Integer = 0
-                If (Not (Me._Tテーブル名TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T口座種別TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T消費税率マスターTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._GINKOUTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._SITENTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T掛け率マスターTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T商品マスターTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T抽出TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T通信文TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T担当者マスターTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T部署マスターTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T分類マスターTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T入庫出庫伝票データTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T入庫出庫明細データTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T会社情報TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T取引先期間抽出TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T取引先マスターTableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T締日TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T入金日TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T分類抽出TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T期間抽出TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                If (Not (Me._T請求書抽出TableAdapter) Is Nothing) Then
-                    count = (count + 1)
-                End If
-                Return count
-            End Get
-        End Property
-        
         '''<summary>
         '''Update rows in top-down order.
         '''</summary>
@@ -10257,12 +10181,6 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Protected Overridable Sub SortSelfReferenceRows(ByVal rows() As Global.System.Data.DataRow, ByVal relation As Global.System.Data.DataRelation, ByVal childFirst As Boolean)
-            Global.System.Array.Sort(Of Global.System.Data.DataRow)(rows, New SelfReferenceComparer(relation, childFirst))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overridable Function MatchTableAdapterConnection(ByVal inputConnection As Global.System.Data.IDbConnection) As Boolean
             If (Not (Me._connection) Is Nothing) Then
                 Return true
@@ -10287,96 +10205,5 @@ Namespace __VisualBasic汎用売上帳_SQLDataSetTableAdapters
             
             UpdateInsertDelete = 1
         End Enum
-        
-        '''<summary>
-        '''Used to sort self-referenced table's rows
-        '''</summary>
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Private Class SelfReferenceComparer
-            Inherits Object
-            Implements Global.System.Collections.Generic.IComparer(Of Global.System.Data.DataRow)
-            
-            Private _relation As Global.System.Data.DataRelation
-            
-            Private _childFirst As Integer
-            
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Friend Sub New(ByVal relation As Global.System.Data.DataRelation, ByVal childFirst As Boolean)
-                MyBase.New
-                Me._relation = relation
-                If childFirst Then
-                    Me._childFirst = -1
-                Else
-                    Me._childFirst = 1
-                End If
-            End Sub
-            
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Private Function GetRoot(ByVal row As Global.System.Data.DataRow, ByRef distance As Integer) As Global.System.Data.DataRow
-                Global.System.Diagnostics.Debug.Assert((Not (row) Is Nothing))
-                Dim root As Global.System.Data.DataRow = row
-                distance = 0
-
-                Dim traversedRows As Global.System.Collections.Generic.IDictionary(Of Global.System.Data.DataRow, Global.System.Data.DataRow) = New Global.System.Collections.Generic.Dictionary(Of Global.System.Data.DataRow, Global.System.Data.DataRow)()
-                traversedRows(row) = row
-
-                Dim parent As Global.System.Data.DataRow = row.GetParentRow(Me._relation, Global.System.Data.DataRowVersion.[Default])
-
-                Do While ((Not (parent) Is Nothing) AndAlso (traversedRows.ContainsKey(parent) = False))
-                    distance = (distance + 1)
-                    root = parent
-                    traversedRows(parent) = parent
-                    parent = parent.GetParentRow(Me._relation, Global.System.Data.DataRowVersion.[Default])
-                Loop
-
-                If (distance = 0) Then
-                    traversedRows.Clear()
-                    traversedRows(row) = row
-                    parent = row.GetParentRow(Me._relation, Global.System.Data.DataRowVersion.Original)
-
-                    Do While ((Not (parent) Is Nothing) AndAlso (traversedRows.ContainsKey(parent) = False))
-                        distance = (distance + 1)
-                        root = parent
-                        traversedRows(parent) = parent
-                        parent = parent.GetParentRow(Me._relation, Global.System.Data.DataRowVersion.Original)
-                    Loop
-                End If
-
-                Return root
-            End Function
-            
-            <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-             Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-            Public Function Compare(ByVal row1 As Global.System.Data.DataRow, ByVal row2 As Global.System.Data.DataRow) As Integer Implements Global.System.Collections.Generic.IComparer(Of Global.System.Data.DataRow).Compare
-                If Object.ReferenceEquals(row1, row2) Then
-                    Return 0
-                End If
-                If (row1 Is Nothing) Then
-                    Return -1
-                End If
-                If (row2 Is Nothing) Then
-                    Return 1
-                End If
-
-                Dim distance1 As Integer = 0
-                Dim root1 As Global.System.Data.DataRow = Me.GetRoot(row1, distance1)
-
-                Dim distance2 As Integer = 0
-                Dim root2 As Global.System.Data.DataRow = Me.GetRoot(row2, distance2)
-
-                If Object.ReferenceEquals(root1, root2) Then
-                    Return (Me._childFirst * distance1.CompareTo(distance2))
-                Else
-                    Global.System.Diagnostics.Debug.Assert(((Not (root1.Table) Is Nothing) AndAlso (Not (root2.Table) Is Nothing)))
-                    If (root1.Table.Rows.IndexOf(root1) < root2.Table.Rows.IndexOf(root2)) Then
-                        Return -1
-                    Else
-                        Return 1
-                    End If
-                End If
-            End Function
-        End Class
     End Class
 End Namespace
