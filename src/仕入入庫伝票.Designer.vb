@@ -65,7 +65,6 @@ Partial Class 仕入入庫伝票
         Me.Q仕入入庫伝票合計抽出TableAdapter = New VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.Q仕入入庫伝票合計抽出TableAdapter()
         Me.T会社情報BindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.T会社情報TableAdapter = New VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.T会社情報TableAdapter()
-        Me.T抽出TableAdapter = New VisualBasic汎用売上帳.__VisualBasic汎用売上帳_SQLDataSetTableAdapters.T抽出TableAdapter()
         Me.T入庫出庫伝票データBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.BindingNavigatorAddNewItem = New System.Windows.Forms.ToolStripButton()
         Me.BindingNavigatorCountItem = New System.Windows.Forms.ToolStripLabel()
@@ -302,10 +301,6 @@ Partial Class 仕入入庫伝票
         'T会社情報TableAdapter
         '
         Me.T会社情報TableAdapter.ClearBeforeFill = True
-        '
-        'T抽出TableAdapter
-        '
-        Me.T抽出TableAdapter.ClearBeforeFill = True
         '
         'T入庫出庫伝票データBindingNavigator
         '
