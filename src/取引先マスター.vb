@@ -20,17 +20,13 @@ Partial Public Class 取引先マスター
             Me.T会社情報TableAdapter.Fill(.T会社情報)
             Me.Q取引先マスターコンボTableAdapter.Fill(.Q取引先マスターコンボ)
             Me.Q担当者マスターコンボTableAdapter.Fill(.Q担当者マスターコンボ)
-            Me.T担当者マスターTableAdapter.Fill(.T担当者マスター)
             Me.QGINKOUTableAdapter.Fill(.QGINKOU)
             Me.QSITENTableAdapter.Fill(.QSITEN)
             Me.Q支店抽出TableAdapter.Fill(.Q支店抽出)
             Me.T締日TableAdapter.Fill(.T締日)
             Me.T入金日TableAdapter.Fill(.T入金日)
-            Me.T入庫出庫伝票データTableAdapter.Fill(.T入庫出庫伝票データ)
             Me.Q取引先コード件数TableAdapter.Fill(.Q取引先コード件数)
             Me.Q取引先コード最終TableAdapter.Fill(.Q取引先コード最終)
-            Me.Q取引先コード既使用TableAdapter.Fill(.Q取引先コード既使用)
-            Me.Q取引先マスターTableAdapter.Fill(.Q取引先マスター)
             Me.T取引先マスターTableAdapter.Fill(.T取引先マスター)
         End With
 
