@@ -5,7 +5,7 @@
 set -e
 cd "$(dirname "$0")"
 mkdir -p run
-export PATH="$PWD/stubs/bin:$PATH" MONO_IOMAP=all
+export PATH="$PWD/stubs/bin:$PATH"
 export ACCESS_STUB_LOG="${ACCESS_STUB_LOG:-$PWD/run/access-stub.log}" DESKTOP_STUB_LOG="${DESKTOP_STUB_LOG:-$PWD/run/desktop-stub.log}"
 # Mono opens the folder C:\Photos\PDF (フォルダを開く) as /Photos/PDF: the desktop stand-in stands there too
 [ -e /Photos/PDF ] || { mkdir -p /Photos && ln -s "$PWD/stubs/bin/desktop-stub" /Photos/PDF; } 2>/dev/null || true
