@@ -404,12 +404,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ仕入件数Row() As Q仕入件数Row
-            Return CType(Me.NewRow,Q仕入件数Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Q仕入件数Row(builder)
         End Function
@@ -454,12 +448,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q仕入件数RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q仕入件数RowDeleting(Me, New Q仕入件数RowChangeEvent(CType(e.Row,Q仕入件数Row), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ仕入件数Row(ByVal row As Q仕入件数Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -657,12 +645,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ仕入最終コードRow() As Q仕入最終コードRow
-            Return CType(Me.NewRow,Q仕入最終コードRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Q仕入最終コードRow(builder)
         End Function
@@ -707,12 +689,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q仕入最終コードRowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q仕入最終コードRowDeleting(Me, New Q仕入最終コードRowChangeEvent(CType(e.Row,Q仕入最終コードRow), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ仕入最終コードRow(ByVal row As Q仕入最終コードRow)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

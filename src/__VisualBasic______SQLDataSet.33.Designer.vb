@@ -458,12 +458,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ商品コード既使用Row() As Q商品コード既使用Row
-            Return CType(Me.NewRow,Q商品コード既使用Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Q商品コード既使用Row(builder)
         End Function
@@ -508,12 +502,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q商品コード既使用RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q商品コード既使用RowDeleting(Me, New Q商品コード既使用RowChangeEvent(CType(e.Row,Q商品コード既使用Row), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ商品コード既使用Row(ByVal row As Q商品コード既使用Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -710,12 +698,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ取引先コード既使用Row() As Q取引先コード既使用Row
-            Return CType(Me.NewRow,Q取引先コード既使用Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Q取引先コード既使用Row(builder)
         End Function
@@ -760,12 +742,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q取引先コード既使用RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q取引先コード既使用RowDeleting(Me, New Q取引先コード既使用RowChangeEvent(CType(e.Row,Q取引先コード既使用Row), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ取引先コード既使用Row(ByVal row As Q取引先コード既使用Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -962,12 +938,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ担当者コード既使用Row() As Q担当者コード既使用Row
-            Return CType(Me.NewRow,Q担当者コード既使用Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Q担当者コード既使用Row(builder)
         End Function
@@ -1012,12 +982,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q担当者コード既使用RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q担当者コード既使用RowDeleting(Me, New Q担当者コード既使用RowChangeEvent(CType(e.Row,Q担当者コード既使用Row), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ担当者コード既使用Row(ByVal row As Q担当者コード既使用Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1187,12 +1151,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindBy分類コード既使用(ByVal 分類コード既使用 As Integer) As Q分類コード既使用Row
-            Return CType(Me.Rows.Find(New Object() {分類コード既使用}),Q分類コード既使用Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Q分類コード既使用DataTable = CType(MyBase.Clone,Q分類コード既使用DataTable)
             cln.InitVars
@@ -1220,12 +1178,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             Me.column分類コード既使用.AllowDBNull = false
             Me.column分類コード既使用.Unique = true
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ分類コード既使用Row() As Q分類コード既使用Row
-            Return CType(Me.NewRow,Q分類コード既使用Row)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -1273,12 +1225,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q分類コード既使用RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q分類コード既使用RowDeleting(Me, New Q分類コード既使用RowChangeEvent(CType(e.Row,Q分類コード既使用Row), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ分類コード既使用Row(ByVal row As Q分類コード既使用Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -1448,12 +1394,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function FindBy部署コード既使用(ByVal 部署コード既使用 As Integer) As Q部署コード既使用Row
-            Return CType(Me.Rows.Find(New Object() {部署コード既使用}),Q部署コード既使用Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Q部署コード既使用DataTable = CType(MyBase.Clone,Q部署コード既使用DataTable)
             cln.InitVars
@@ -1481,12 +1421,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             Me.column部署コード既使用.AllowDBNull = false
             Me.column部署コード既使用.Unique = true
         End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ部署コード既使用Row() As Q部署コード既使用Row
-            Return CType(Me.NewRow,Q部署コード既使用Row)
-        End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -1534,12 +1468,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q部署コード既使用RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q部署コード既使用RowDeleting(Me, New Q部署コード既使用RowChangeEvent(CType(e.Row,Q部署コード既使用Row), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ部署コード既使用Row(ByVal row As Q部署コード既使用Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

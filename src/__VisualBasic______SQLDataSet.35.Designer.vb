@@ -416,12 +416,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveT分類マスターRow(ByVal row As T分類マスターRow)
-            Me.Rows.Remove(row)
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
             Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
             Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
@@ -614,12 +608,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ仕入入庫明細件数Row() As Q仕入入庫明細件数Row
-            Return CType(Me.NewRow,Q仕入入庫明細件数Row)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Q仕入入庫明細件数Row(builder)
         End Function
@@ -664,12 +652,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q仕入入庫明細件数RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q仕入入庫明細件数RowDeleting(Me, New Q仕入入庫明細件数RowChangeEvent(CType(e.Row,Q仕入入庫明細件数Row), e.Action))
             End If
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ仕入入庫明細件数Row(ByVal row As Q仕入入庫明細件数Row)
-            Me.Rows.Remove(row)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -866,12 +848,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ売上出庫明細件数Row() As Q売上出庫明細件数Row
-            Return CType(Me.NewRow,Q売上出庫明細件数Row)
-        End Function
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Q売上出庫明細件数Row(builder)
         End Function
@@ -916,12 +892,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q売上出庫明細件数RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q売上出庫明細件数RowDeleting(Me, New Q売上出庫明細件数RowChangeEvent(CType(e.Row,Q売上出庫明細件数Row), e.Action))
             End If
-        End Sub
-
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ売上出庫明細件数Row(ByVal row As Q売上出庫明細件数Row)
-            Me.Rows.Remove(row)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -464,56 +464,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         End If
     End Sub
     
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-        Dim ds As __VisualBasic汎用売上帳_SQLDataSet = New __VisualBasic汎用売上帳_SQLDataSet()
-        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-        any.Namespace = ds.Namespace
-        sequence.Items.Add(any)
-        type.Particle = sequence
-        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-        If xs.Contains(dsSchema.TargetNamespace) Then
-            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-            Try 
-                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                dsSchema.Write(s1)
-                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                Do While schemas.MoveNext
-                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                    s2.SetLength(0)
-                    schema.Write(s2)
-                    If (s1.Length = s2.Length) Then
-                        s1.Position = 0
-                        s2.Position = 0
-                        
-                        Do While ((s1.Position <> s1.Length)  _
-                                    AndAlso (s1.ReadByte = s2.ReadByte))
-                            
-                            
-                        Loop
-                        If (s1.Position = s1.Length) Then
-                            Return type
-                        End If
-                    End If
-                    
-                Loop
-            Finally
-                If (Not (s1) Is Nothing) Then
-                    s1.Close
-                End If
-                If (Not (s2) Is Nothing) Then
-                    s2.Close
-                End If
-            End Try
-        End If
-        xs.Add(dsSchema)
-        Return type
-    End Function
-    
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub Tテーブル名RowChangeEventHandler(ByVal sender As Object, ByVal e As Tテーブル名RowChangeEvent)
     

@@ -132,12 +132,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function NewQ売上件数Row() As Q売上件数Row
-            Return CType(Me.NewRow,Q売上件数Row)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Q売上件数Row(builder)
         End Function
@@ -182,12 +176,6 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
             If (Not (Me.Q売上件数RowDeletingEvent) Is Nothing) Then
                 RaiseEvent Q売上件数RowDeleting(Me, New Q売上件数RowChangeEvent(CType(e.Row,Q売上件数Row), e.Action))
             End If
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub RemoveQ売上件数Row(ByVal row As Q売上件数Row)
-            Me.Rows.Remove(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
