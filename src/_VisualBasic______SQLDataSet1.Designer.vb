@@ -778,33 +778,4 @@ Partial Public Class __VisualBasic汎用売上帳_SQLDataSet
         End Get
     End Property
     
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Protected Overrides Sub InitializeDerivedDataSet()
-        Me.BeginInit
-        Me.InitClass
-        Me.EndInit
-    End Sub
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Overrides Function Clone() As Global.System.Data.DataSet
-        Dim cln As __VisualBasic汎用売上帳_SQLDataSet = CType(MyBase.Clone,__VisualBasic汎用売上帳_SQLDataSet)
-        cln.InitVars
-        cln.SchemaSerializationMode = Me.SchemaSerializationMode
-        Return cln
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Protected Overrides Function ShouldSerializeTables() As Boolean
-        Return false
-    End Function
-    
-    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Protected Overrides Function ShouldSerializeRelations() As Boolean
-        Return false
-    End Function
-    
 End Class
