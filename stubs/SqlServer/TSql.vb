@@ -5,9 +5,9 @@ Imports System.Text
 Imports System.Text.RegularExpressions
 
 Public Enum TokKind
-    Space   ' white space and comments
+    Space   ' white space and -- comments
     Word    ' bare identifier or keyword
-    Quoted  ' [identifier] or "identifier"
+    Quoted  ' [identifier]
     Str     ' 'string' or N'string'
     Var     ' @name
     Num
@@ -64,10 +64,6 @@ Public Module TSql
             ElseIf c = "-"c AndAlso i + 1 < n AndAlso sql(i + 1) = "-"c Then
                 While i < n AndAlso sql(i) <> vbLf : i += 1 : End While
                 kind = TokKind.Space
-            ElseIf c = "/"c AndAlso i + 1 < n AndAlso sql(i + 1) = "*"c Then
-                Dim e As Integer = sql.IndexOf("*/", i + 2, StringComparison.Ordinal)
-                i = If(e < 0, n, e + 2)
-                kind = TokKind.Space
             ElseIf c = "'"c OrElse ((c = "N"c OrElse c = "n"c) AndAlso i + 1 < n AndAlso sql(i + 1) = "'"c) Then
                 i = sql.IndexOf("'"c, start) + 1
                 Do
@@ -76,18 +72,17 @@ Public Module TSql
                     If i < n AndAlso sql(i) = "'"c Then i += 1 Else Exit Do
                 Loop
                 kind = TokKind.Str
-            ElseIf c = "["c OrElse c = """"c Then
-                Dim close As Char = If(c = "["c, "]"c, """"c)
+            ElseIf c = "["c Then
                 i += 1
                 Do
-                    While i < n AndAlso sql(i) <> close : i += 1 : End While
+                    While i < n AndAlso sql(i) <> "]"c : i += 1 : End While
                     i += 1
-                    If i < n AndAlso sql(i) = close Then i += 1 Else Exit Do
+                    If i < n AndAlso sql(i) = "]"c Then i += 1 Else Exit Do
                 Loop
                 kind = TokKind.Quoted
             ElseIf c = "@"c Then
                 i += 1
-                While i < n AndAlso (sql(i) = "@"c OrElse IsWordChar(sql(i))) : i += 1 : End While
+                While i < n AndAlso IsWordChar(sql(i)) : i += 1 : End While
                 kind = TokKind.Var
             ElseIf Char.IsDigit(c) Then
                 While i < n AndAlso (Char.IsDigit(sql(i)) OrElse sql(i) = "."c) : i += 1 : End While
@@ -139,40 +134,14 @@ Public Module TSql
         Return sb.ToString()
     End Function
 
-    ''' <summary>Splits a batch into statements: at ';', and (as T-SQL allows) where a statement keyword starts a new
-    ''' statement without one, e.g. INSERT ... VALUES (...) INSERT ..., or SET NOCOUNT ON SELECT ...</summary>
+    ''' <summary>Splits a batch into statements at ';' (the adapters' INSERT and UPDATE end with "; SELECT ...").</summary>
     Public Function SplitStatements(t As List(Of Tok)) As List(Of List(Of Tok))
         Dim result As New List(Of List(Of Tok))
         Dim cur As New List(Of Tok)
-        Dim depth As Integer = 0
-        Dim first As String = ""
-        Dim prev As String = ""
-        Dim sawSet As Boolean = False, sawBody As Boolean = False
         For Each tk In t
-            If tk.IsSym(";") AndAlso depth = 0 Then
-                result.Add(cur) : cur = New List(Of Tok) : first = "" : prev = "" : sawSet = False : sawBody = False
+            If tk.IsSym(";") Then
+                result.Add(cur) : cur = New List(Of Tok)
                 Continue For
-            End If
-            If tk.Kind = TokKind.Word AndAlso depth = 0 AndAlso first <> "" Then
-                Dim starts As Boolean = False
-                Select Case tk.Name
-                    Case "INSERT", "UPDATE", "DELETE", "CREATE", "DROP", "ALTER", "DECLARE", "EXEC", "EXECUTE", "USE", "PRINT"
-                        starts = prev <> "ON" AndAlso prev <> "FOR"
-                    Case "SET"
-                        starts = Not (first = "UPDATE" AndAlso Not sawSet)
-                    Case "SELECT"
-                        starts = Not ({"UNION", "ALL", "EXCEPT", "INTERSECT", "AS"}.Contains(prev) OrElse
-                                      ((first = "INSERT" OrElse first = "WITH") AndAlso Not sawBody))
-                End Select
-                If starts Then result.Add(cur) : cur = New List(Of Tok) : first = "" : sawSet = False : sawBody = False
-            End If
-            If tk.IsSym("(") Then depth += 1
-            If tk.IsSym(")") Then depth -= 1
-            If tk.Kind <> TokKind.Space Then
-                prev = tk.Name
-                If first = "" Then first = prev
-                If depth = 0 AndAlso tk.Kind = TokKind.Word AndAlso prev = "SET" Then sawSet = True
-                If depth = 0 AndAlso tk.Kind = TokKind.Word AndAlso (prev = "VALUES" OrElse prev = "SELECT") Then sawBody = True
             End If
             cur.Add(tk)
         Next
@@ -227,14 +196,7 @@ Public Module TSql
                 identityCol = first.Name
                 identityItem = item
             End If
-            If typeName.Contains("CHAR") OrElse typeName.Contains("TEXT") Then
-                Dim co = item.FindIndex(Function(x) x.IsWord("COLLATE"))
-                If co >= 0 Then
-                    item(NextSig(item, co)) = New Tok(TokKind.Word, "NOCASE")
-                Else
-                    item.Add(New Tok(TokKind.Word, " COLLATE NOCASE"))
-                End If
-            End If
+            If typeName.Contains("CHAR") OrElse typeName.Contains("TEXT") Then item.Add(New Tok(TokKind.Word, " COLLATE NOCASE"))
         Next
         If identityItem IsNot Nothing AndAlso pkCols.Count = 1 AndAlso pkCols(0) = identityCol Then
             items.Remove(pkItem)
@@ -255,10 +217,6 @@ Public Module TSql
     Public Function Rewrite(t As List(Of Tok), names As ICollection(Of String), usedVars As ISet(Of String)) As String
         If FirstWord(t) = "CREATE" AndAlso FirstWord(t, 1) = "TABLE" Then t = RewriteCreateTable(t)
         Dim sb As New StringBuilder()
-        Dim depth As Integer = 0
-        Dim limits As New Stack(Of KeyValuePair(Of Integer, String))  ' depth of the SELECT, LIMIT text
-        Dim inLike As Boolean = False
-        Dim likeDepth As Integer = 0
         Dim quoteIdx As Integer = -1
         Dim i As Integer = 0
         While i < t.Count
@@ -271,46 +229,20 @@ Public Module TSql
                         i = nx + 1 : Continue While
                     End If
                     If tk.Kind = TokKind.Word Then
-                        If inLike AndAlso {"AND", "OR", "ESCAPE", "THEN", "WHEN", "ELSE", "END", "ORDER", "GROUP", "HAVING", "UNION", "FROM", "WHERE"}.Contains(nm) Then inLike = False
                         If i = quoteIdx Then
                             sb.Append("'"c).Append(tk.Text).Append("'"c) : i += 1 : Continue While
                         End If
                         Select Case nm
-                            Case "LIKE"
-                                inLike = True : likeDepth = depth
                             Case "SCOPE_IDENTITY"
                                 sb.Append("last_insert_rowid") : i += 1 : Continue While
                             Case "ISNULL"
                                 If SigAt(t, nx).IsSym("(") Then sb.Append("ifnull") : i += 1 : Continue While
                             Case "DATEADD"
                                 If SigAt(t, nx).IsSym("(") AndAlso SigAt(t, NextSig(t, nx)).Kind = TokKind.Word Then quoteIdx = NextSig(t, nx)
-                            Case "CLUSTERED", "NONCLUSTERED"
-                                i += 1 : Continue While
                             Case "MAX"
                                 Dim pv = PrevSig(t, i)
                                 If SigAt(t, pv).IsSym("(") AndAlso SigAt(t, PrevSig(t, pv)).Name.Contains("VAR") Then
                                     sb.Append("1073741823") : i += 1 : Continue While
-                                End If
-                            Case "TOP"
-                                Dim pv = SigAt(t, PrevSig(t, i)).Name
-                                If pv = "SELECT" OrElse pv = "DISTINCT" OrElse pv = "ALL" Then
-                                    Dim j = nx
-                                    Dim limit As String
-                                    If SigAt(t, j).IsSym("(") Then
-                                        Dim close = t.FindIndex(j, Function(x) x.IsSym(")"))
-                                        limit = Join(t.GetRange(j + 1, close - j - 1))
-                                        j = close
-                                    Else
-                                        limit = SigAt(t, j).Text
-                                    End If
-                                    j = NextSig(t, j)
-                                    If SigAt(t, j).IsWord("PERCENT") Then
-                                        j = NextSig(t, j)
-                                    Else
-                                        If SigAt(t, j).IsWord("WITH") Then j = NextSig(t, NextSig(t, j))
-                                        limits.Push(New KeyValuePair(Of Integer, String)(depth, limit))
-                                    End If
-                                    i = j : Continue While
                                 End If
                         End Select
                     End If
@@ -320,36 +252,18 @@ Public Module TSql
                     If IsoDateLiteral.IsMatch(s) AndAlso ParseDate(s.Substring(1, s.Length - 2), d) Then s = "'" & d.ToString(DateFmt, CultureInfo.InvariantCulture) & "'"
                     sb.Append(s) : i += 1 : Continue While
                 Case TokKind.Var
-                    If tk.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
-                        sb.Append("last_insert_rowid()") : i += 1 : Continue While
-                    End If
                     Dim known = names.FirstOrDefault(Function(x) String.Equals(x, tk.Text, StringComparison.OrdinalIgnoreCase))
                     Dim v = If(known, tk.Text)
                     usedVars.Add(v)
                     sb.Append(v) : i += 1 : Continue While
                 Case TokKind.Sym
-                    Select Case tk.Text
-                        Case "("
-                            depth += 1
-                        Case ")"
-                            While limits.Count > 0 AndAlso limits.Peek().Key = depth
-                                sb.Append(" LIMIT ").Append(limits.Pop().Value).Append(" "c)
-                            End While
-                            depth -= 1
-                            If inLike AndAlso depth < likeDepth Then inLike = False
-                        Case ","
-                            If inLike AndAlso depth = likeDepth Then inLike = False
-                        Case "+"
-                            If inLike OrElse SigAt(t, nx).Kind = TokKind.Str OrElse SigAt(t, PrevSig(t, i)).Kind = TokKind.Str Then
-                                sb.Append("||") : i += 1 : Continue While
-                            End If
-                    End Select
+                    ' joining strings: every + of the project's SQL that joins strings stands next to a string literal
+                    If tk.Text = "+" AndAlso (SigAt(t, nx).Kind = TokKind.Str OrElse SigAt(t, PrevSig(t, i)).Kind = TokKind.Str) Then
+                        sb.Append("||") : i += 1 : Continue While
+                    End If
             End Select
             sb.Append(tk.Text)
             i += 1
-        End While
-        While limits.Count > 0
-            sb.Append(" LIMIT ").Append(limits.Pop().Value)
         End While
         Return sb.ToString()
     End Function
@@ -375,12 +289,7 @@ Public Module TSql
             i += 1
         End While
         params = String.Join(vbLf, lines)
-        Dim b = t.Skip(i + 1).ToList()
-        Dim f = NextSig(b, -1)
-        Dim l = PrevSig(b, b.Count)
-        While l >= 0 AndAlso b(l).IsSym(";") : l = PrevSig(b, l) : End While
-        If SigAt(b, f).IsWord("BEGIN") AndAlso SigAt(b, l).IsWord("END") Then b = b.GetRange(f + 1, l - f - 1)
-        body = Join(b).Trim()
+        body = Join(t.Skip(i + 1)).Trim()
         Return name IsNot Nothing
     End Function
 
