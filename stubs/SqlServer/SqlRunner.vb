@@ -28,7 +28,6 @@ Public Class SqlRunner
         End If
         For Each st In SplitStatements(toks)
             Dim kw = FirstWord(st)
-            If kw = "SET" OrElse kw = "USE" Then Continue For ' session options and the database name mean nothing to SQLite
             Try
                 RunStatement(st, kw, params, doneToken)
             Catch ex As Exception
@@ -120,7 +119,6 @@ Public Class SqlRunner
         If v Is Nothing Then Return DBNull.Value
         If TypeOf v Is DateTime Then Return CDate(v).ToString(DateFmt, CultureInfo.InvariantCulture)
         If TypeOf v Is Boolean Then Return If(CBool(v), 1L, 0L)
-        If TypeOf v Is Decimal Then Return CDbl(v)
         Return v
     End Function
 End Class

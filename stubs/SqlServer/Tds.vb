@@ -1,5 +1,5 @@
 ' The TDS side of the SQL Server stand-in (see Program.vb): one session per client connection, the messages the
-' managed SqlClient sends (PRELOGIN, LOGIN7, SQL batch, RPC, transaction manager request, attention) and the tokens
+' managed SqlClient sends (PRELOGIN, LOGIN7, SQL batch, RPC, transaction manager request) and the tokens
 ' it reads back. Layouts follow the MS-TDS specification (TDS 7.4).
 Imports System.Globalization
 Imports System.IO
@@ -10,7 +10,7 @@ Imports Microsoft.Data.Sqlite
 ''' <summary>Token stream of one answer. Every DONE is written with DONE_MORE; Finish clears it on the last one.</summary>
 Public Class TdsBuf
     Public Const DONE As Integer = &HFD, DONEPROC As Integer = &HFE, DONEINPROC As Integer = &HFF
-    Public Const DONE_MORE As Integer = 1, DONE_ERROR As Integer = 2, DONE_COUNT As Integer = &H10, DONE_ATTN As Integer = &H20
+    Public Const DONE_MORE As Integer = 1, DONE_ERROR As Integer = 2, DONE_COUNT As Integer = &H10
     Public Const CMD_SELECT As Integer = &HC1, CMD_INSERT As Integer = &HC3, CMD_DELETE As Integer = &HC4, CMD_UPDATE As Integer = &HC5
     ' SQL_Latin1_General_CP1_CI_AS; only NVARCHAR data is ever sent, so the code page is not used for data
     Public Shared ReadOnly Collation As Byte() = {&H9, &H4, &HD0, &H0, &H34}
@@ -194,14 +194,13 @@ Public Class TdsReader
         Return ms.ToArray()
     End Function
 
-    ''' <summary>A parameter's TYPE_INFO and value: Long, Double, Decimal, Boolean, DateTime, String, Byte() or DBNull.</summary>
+    ''' <summary>A parameter's TYPE_INFO and value: Long, Boolean, DateTime, String or DBNull (the program sends int, bit,
+    ''' datetime and nvarchar/nchar parameters).</summary>
     Public Function ParamValue() As Object
         Dim t = B()
         Select Case t
-            Case &H26, &H68, &H6D, &H6F, &H6E, &H6A, &H6C, &H24 ' INTN BITN FLTN DATETIMN MONEYN DECIMALN NUMERICN GUID
+            Case &H26, &H68, &H6F ' INTN BITN DATETIMN
                 B()
-                Dim scale As Integer = 0
-                If t = &H6A OrElse t = &H6C Then B() : scale = B()
                 Dim n = B()
                 If n = 0 Then Return DBNull.Value
                 Dim v = Bytes(n)
@@ -214,22 +213,12 @@ Public Class TdsReader
                             Case Else : Return BitConverter.ToInt64(v, 0)
                         End Select
                     Case &H68 : Return v(0) <> 0
-                    Case &H6D : Return If(n = 4, CDbl(BitConverter.ToSingle(v, 0)), BitConverter.ToDouble(v, 0))
-                    Case &H6F
-                        If n = 4 Then Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToUInt16(v, 0)).AddMinutes(BitConverter.ToUInt16(v, 2))
+                    Case Else
                         Return New DateTime(1900, 1, 1).AddDays(BitConverter.ToInt32(v, 0)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(v, 4) / 0.3))
-                    Case &H6E
-                        If n = 4 Then Return BitConverter.ToInt32(v, 0) / 10000D
-                        Return ((CLng(BitConverter.ToInt32(v, 0)) << 32) Or BitConverter.ToUInt32(v, 4)) / 10000D
-                    Case &H6A, &H6C
-                        Dim part = Function(k As Integer) If(1 + k * 4 < n, BitConverter.ToInt32(v, 1 + k * 4), 0)
-                        Return New Decimal(part(0), part(1), part(2), v(0) = 0, CByte(scale))
-                    Case Else : Return New Guid(v).ToString()
                 End Select
-            Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD ' NVARCHAR NCHAR VARCHAR CHAR VARBINARY BINARY
+            Case &HE7, &HEF ' NVARCHAR NCHAR
                 Dim maxLen = U16()
-                Dim isChar = t <> &HA5 AndAlso t <> &HAD
-                If isChar Then Pos += 5 ' collation
+                Pos += 5 ' collation
                 Dim v As Byte()
                 If maxLen = &HFFFF Then
                     v = Plp()
@@ -238,18 +227,7 @@ Public Class TdsReader
                     v = If(n = &HFFFF, Nothing, Bytes(n))
                 End If
                 If v Is Nothing Then Return DBNull.Value
-                If t = &HE7 OrElse t = &HEF Then Return Encoding.Unicode.GetString(v)
-                If isChar Then Return Encoding.Latin1.GetString(v)
-                Return v
-            Case &H63, &H23, &H22 ' NTEXT TEXT IMAGE
-                I32()
-                If t <> &H22 Then Pos += 5
-                Dim n = I32()
-                If n = -1 Then Return DBNull.Value
-                Dim v = Bytes(n)
-                If t = &H63 Then Return Encoding.Unicode.GetString(v)
-                If t = &H23 Then Return Encoding.Latin1.GetString(v)
-                Return v
+                Return Encoding.Unicode.GetString(v)
         End Select
         Throw New NotSupportedException("parameter of TDS type 0x" & t.ToString("X2") & " is not supported by the stand-in")
     End Function
@@ -285,10 +263,6 @@ Public Class TdsSession
                     Case &H1 : SqlBatch(msg)
                     Case &H3 : Rpc(msg)
                     Case &HE : TransactionRequest(msg)
-                    Case &H6
-                        Dim o As New TdsBuf()
-                        o.WriteDone(TdsBuf.DONE, TdsBuf.DONE_ATTN, 0, 0)
-                        Send(o)
                     Case Else
                         Console.Error.WriteLine("unsupported TDS message type 0x" & type.ToString("X2"))
                         Exit Do
