@@ -117,7 +117,8 @@ Module Program
         Return c
     End Function
 
-    ''' <summary>T-SQL DATEADD(part, n, date) on 'yyyy-MM-dd HH:mm:ss' text (the part arrives quoted, see TSql.Rewrite).</summary>
+    ''' <summary>T-SQL DATEADD(part, n, date) on 'yyyy-MM-dd HH:mm:ss' text (the part arrives quoted, see TSql.Rewrite);
+    ''' the schema adds months and years.</summary>
     Private Function DateAdd(part As Object, n As Object, d As Object) As String
         Dim dt As DateTime
         If d Is Nothing OrElse n Is Nothing OrElse IsDBNull(d) OrElse IsDBNull(n) OrElse Not ParseDate(Convert.ToString(d, CultureInfo.InvariantCulture), dt) Then Return Nothing
@@ -125,11 +126,6 @@ Module Program
         Select Case Convert.ToString(part).ToLowerInvariant()
             Case "year", "yy", "yyyy" : dt = dt.AddYears(k)
             Case "month", "mm", "m" : dt = dt.AddMonths(k)
-            Case "day", "dd", "d", "dayofyear", "dy", "y", "weekday", "dw" : dt = dt.AddDays(k)
-            Case "week", "wk", "ww" : dt = dt.AddDays(7 * k)
-            Case "hour", "hh" : dt = dt.AddHours(k)
-            Case "minute", "mi", "n" : dt = dt.AddMinutes(k)
-            Case "second", "ss", "s" : dt = dt.AddSeconds(k)
             Case Else : Return Nothing
         End Select
         Return dt.ToString(DateFmt, CultureInfo.InvariantCulture)
