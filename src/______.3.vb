@@ -16,6 +16,11 @@ Partial Public Class 売上出庫伝票
         ' Writes inserts, updates and deletes for every table in this DataSet that has an adapter
         ' set on the manager. On an error it rolls back and rethrows, so nothing is saved.
         Me.TableAdapterManager.UpdateAll(Me.__VisualBasic汎用売上帳_SQLDataSet)
+        ' The number list and the last number show the vouchers saved. Refilling the list puts its first number into
+        ' the number box, which then reads its voucher's number again.
+        Me.Q売上出庫伝票TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q売上出庫伝票)
+        Me.Q売上最終コードTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q売上最終コード)
+        伝票番号ComboBox.DataBindings("Text").ReadValue()
 
         明細合計表示(伝票番号ComboBox.Text)
         MsgBox("  保存しました。  ", vbInformation)

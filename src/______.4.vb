@@ -141,6 +141,9 @@ Partial Public Class 売上出庫伝票
         ' earlier value, while the name, category and list price are still filled in.
         If Double.TryParse(掛け率ComboBox.Text, col4) Then
             newcol4 = Convert.ToString(Double.Parse(drv("標準価格")) * col4 / 100)
+            ' A line already holding this product keeps its own price.
+            Dim 明細 As DataRowView = TryCast(T入庫出庫明細データBindingSource.Current, DataRowView)
+            If 明細 IsNot Nothing AndAlso 明細("出庫商品コード").Equals(drv("商品コード")) Then newcol4 = Convert.ToString(明細("販売価格"))
             '販売価格ダミーに反映
             販売価格TextBoxダミー.Text = newcol4
 
@@ -160,6 +163,9 @@ Partial Public Class 売上出庫伝票
         Dim col4 As Double
         If Double.TryParse(掛け率ComboBox.Text, col4) Then
             newcol4 = Convert.ToString(Double.Parse(drv("標準価格")) * col4 / 100)
+            ' A line shown at its own rate keeps its own price.
+            Dim 明細 As DataRowView = TryCast(T入庫出庫明細データBindingSource.Current, DataRowView)
+            If 明細 IsNot Nothing AndAlso Convert.ToString(明細("売上掛け率")) = 掛け率ComboBox.Text Then newcol4 = Convert.ToString(明細("販売価格"))
             '販売価格ダミーに反映
             販売価格TextBoxダミー.Text = newcol4
             販売価格TextBox.Text = Val(販売価格TextBoxダミー.Text)
@@ -168,11 +174,11 @@ Partial Public Class 売上出庫伝票
     End Sub
 
     ''' <summary>
-    ''' The sales total is the selling price dummy times the quantity. For example, 800 × 3 gives
-    ''' 2400. The guard checks the list price dummy, so no total is computed before a product is
-    ''' chosen.
+    ''' The sales total is the selling price dummy times the quantity, when either changes. For example,
+    ''' 800 × 3 gives 2400. The guard checks the list price dummy, so no total is computed before a
+    ''' product is chosen.
     ''' </summary>
-    Private Sub 出庫数量ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles 出庫数量ComboBox.SelectedIndexChanged
+    Private Sub 出庫数量ComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles 出庫数量ComboBox.SelectedIndexChanged, 販売価格TextBoxダミー.TextChanged
 
         '標準価格TextBoxダミーの空判定
         If 標準価格TextBoxダミー.Text = "" Then
@@ -180,7 +186,7 @@ Partial Public Class 売上出庫伝票
         End If
         '販売価格 × 数量
         '売上合計に計上キャストしてデータを代入
-        売上合計TextBox.Text = Val(販売価格TextBoxダミー.Text * 出庫数量ComboBox.Text)
+        売上合計TextBox.Text = Val(販売価格TextBoxダミー.Text) * Val(出庫数量ComboBox.Text)
 
     End Sub
 

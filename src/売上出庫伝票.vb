@@ -9,6 +9,7 @@ Partial Public Class 売上出庫伝票
             For Each c As Control In page.Controls
                 For Each b As Binding In c.DataBindings
                     AddHandler b.Parse, AddressOf 空欄をNullにする
+                    AddHandler b.Parse, AddressOf 編集を始める
                 Next
             Next
         Next
@@ -24,21 +25,43 @@ Partial Public Class 売上出庫伝票
         Me.Q分類マスターコンボTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q分類マスターコンボ)
         Me.T会社情報TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.T会社情報)
         Me.Q売上最終コードTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q売上最終コード)
+        ' Purchase vouchers share the table: this screen shows those whose number begins with 売上頭文字, as Q売上出庫伝票 does.
+        Me.T入庫出庫伝票データBindingSource.Filter = "伝票番号 LIKE '" & Convert.ToString(Me.__VisualBasic汎用売上帳_SQLDataSet.T会社情報(0)("売上頭文字")).Replace("'", "''") & "*'"
         Me.T入庫出庫伝票データTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.T入庫出庫伝票データ)
         Me.T入庫出庫明細データTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.T入庫出庫明細データ)
-
-        '表示中の伝票の明細と合計
-        明細合計表示(伝票番号ComboBox.Text)
     End Sub
 
     ''' <summary>
-    ''' The code fills these two bound boxes, so their text goes to the row when it differs from it.
-    ''' .NET writes every bound box at EndEdit; Mono writes a box only when it is left.
+    ''' Each voucher shown (Load, moves, 検索, 新規登録, 削除) shows its own lines, totals and discount, and the names
+    ''' beside its codes (none where it has no code).
+    ''' </summary>
+    Private Sub T入庫出庫伝票データBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles T入庫出庫伝票データBindingSource.CurrentChanged
+        Dim 伝票 As DataRowView = TryCast(Me.T入庫出庫伝票データBindingSource.Current, DataRowView)
+        If 伝票 Is Nothing Then Exit Sub
+        明細合計表示(Convert.ToString(伝票("伝票番号")))
+        売上値引額TextBoxダミー.Text = Convert.ToString(伝票("値引額"))
+        For Each コード As ComboBox In {取引先コードComboBox, 納品先コードComboBox, 売上担当者コードComboBox}
+            結び付いた欄を出す(TabPage1, コード.DataSource, IsDBNull(伝票(コード.DataBindings("Text").BindingMemberInfo.BindingField)))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A voucher just added (新規登録) is the one shown; Mono's AddNew leaves the position on the voucher that was current.
+    ''' </summary>
+    Private Sub T入庫出庫伝票データBindingSource_ListChanged(sender As Object, e As ComponentModel.ListChangedEventArgs) Handles T入庫出庫伝票データBindingSource.ListChanged
+        If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso DirectCast(Me.T入庫出庫伝票データBindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.T入庫出庫伝票データBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The code fills these two bound boxes, so their text goes to the row when its amount differs from the row's
+    ''' (an empty field counts as 0). .NET writes every bound box at EndEdit; Mono writes a box only when it is left.
     ''' </summary>
     Private Sub 代入TextBox_TextChanged(sender As Object, e As EventArgs) Handles 販売価格TextBox.TextChanged, 売上値引額TextBox.TextChanged
         Dim b As Binding = DirectCast(sender, Control).DataBindings("Text")
         Dim 行 As DataRowView = TryCast(DirectCast(b.DataSource, BindingSource).Current, DataRowView)
-        If 行 IsNot Nothing AndAlso Convert.ToString(行(b.BindingMemberInfo.BindingField)) <> b.Control.Text Then
+        If 行 IsNot Nothing AndAlso Val(Convert.ToString(行(b.BindingMemberInfo.BindingField))) <> Val(b.Control.Text) Then
             b.WriteValue()
         End If
     End Sub
@@ -50,9 +73,14 @@ Partial Public Class 売上出庫伝票
     Private Sub 明細合計表示(伝票番号 As String)
         Me.Q売上出庫明細抽出TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q売上出庫明細抽出, 伝票番号)
         Me.Q売上出庫伝票合計抽出TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q売上出庫伝票合計抽出)
-        ' The filter leaves the totals empty for a voucher that has no saved lines.
+        ' The filter leaves the totals empty for a voucher that is not saved.
         Dim 条件 As String = "伝票番号 = '" & 伝票番号.Replace("'", "''") & "'"
         Me.Q売上出庫伝票合計抽出BindingSource.Filter = 条件
+        結び付いた欄を出す(TabPage1, Me.Q売上出庫伝票合計抽出BindingSource, Me.Q売上出庫伝票合計抽出BindingSource.Count = 0)
+        ' The line being edited is ended and the first line made current before the filter changes: Mono keeps the
+        ' position, past the last line when the next voucher has fewer.
+        Me.T入庫出庫明細データBindingSource.EndEdit()
+        Me.T入庫出庫明細データBindingSource.Position = 0
         Me.T入庫出庫明細データBindingSource.Filter = 条件
     End Sub
 
@@ -71,28 +99,22 @@ Partial Public Class 売上出庫伝票
         If index >= 0 Then
             Me.T入庫出庫伝票データBindingSource.Position = index
         End If
-
-        明細合計表示(伝票番号ComboBox.Text)
     End Sub
 
     Private Sub 最初へButton_Click(sender As Object, e As EventArgs) Handles 最初へButton.Click
         Me.T入庫出庫伝票データBindingSource.MoveFirst()
-        明細合計表示(伝票番号ComboBox.Text)
     End Sub
 
     Private Sub 前へButton_Click(sender As Object, e As EventArgs) Handles 前へButton.Click
         Me.T入庫出庫伝票データBindingSource.MovePrevious()
-        明細合計表示(伝票番号ComboBox.Text)
     End Sub
 
     Private Sub 次へButton_Click(sender As Object, e As EventArgs) Handles 次へButton.Click
         Me.T入庫出庫伝票データBindingSource.MoveNext()
-        明細合計表示(伝票番号ComboBox.Text)
     End Sub
 
     Private Sub 最後へButton_Click(sender As Object, e As EventArgs) Handles 最後へButton.Click
         Me.T入庫出庫伝票データBindingSource.MoveLast()
-        明細合計表示(伝票番号ComboBox.Text)
     End Sub
 
     Private Sub 新規登録Button_Click(sender As Object, e As EventArgs) Handles 新規登録Button.Click
@@ -100,7 +122,6 @@ Partial Public Class 売上出庫伝票
         Dim 伝票 As DataRowView = DirectCast(Me.T入庫出庫伝票データBindingSource.AddNew(), DataRowView)
         伝票("入力日") = Today
         入力日TextBox.DataBindings("Text").ReadValue()
-        明細合計表示("")
     End Sub
 
     Private Sub 変更Button_Click(sender As Object, e As EventArgs) Handles 変更Button.Click
@@ -121,7 +142,6 @@ Partial Public Class 売上出庫伝票
             Me.T入庫出庫明細データBindingSource.RemoveAt(0)
         Loop
         Me.T入庫出庫伝票データBindingSource.RemoveCurrent()
-        明細合計表示(伝票番号ComboBox.Text)
     End Sub
 
     Private Sub クリアButton_Click(sender As Object, e As EventArgs) Handles クリアButton.Click
@@ -193,6 +213,10 @@ Partial Public Class 売上出庫伝票
         Dim index As Integer = Me.T入庫出庫明細データBindingSource.Find("明細番号", CInt(Me.選択行TextBox.Text))
         If index >= 0 Then
             Me.T入庫出庫明細データBindingSource.Position = index
+            ' Then the line's category, whose product list holds the line's product; refilling the list puts its
+            ' first product into the product box, which then reads the line's again.
+            分類コードComboBox.Text = Convert.ToString(DirectCast(dgvr.DataBoundItem, DataRowView)("分類コード"))
+            商品抽出ComboBox.DataBindings("Text").ReadValue()
             Me.タブインデックス.SelectedIndex = 1
         End If
     End Sub

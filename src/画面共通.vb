@@ -35,6 +35,28 @@ Module 画面共通
     End Sub
 
     ''' <summary>
+    ''' 欄の値を行に書く前にその行の編集を始める (.NET のバインドと同じ)。書いた値は CancelEdit (クリア・検索) で戻り、
+    ''' 伝票番号の重なりは編集を終えるときに調べられる。Mono のバインドは最初に出した行でしか編集を始めない。
+    ''' </summary>
+    Sub 編集を始める(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        TryCast(DirectCast(sender, Binding).BindingManagerBase.Current, ComponentModel.IEditableObject)?.BeginEdit()
+    End Sub
+
+    ''' <summary>
+    ''' 元 (一覧) に結び付いた画面の欄を、空欄なら空に、そうでなければ一覧の今の行の値にする。Mono は行のない一覧の欄や、
+    ''' コードが空になった一覧の欄 (一覧の位置は動かない) を書き換えないので、前の伝票の値が残る。
+    ''' </summary>
+    Sub 結び付いた欄を出す(ByVal 画面 As Control, ByVal 元 As Object, ByVal 空欄 As Boolean)
+        For Each c As Control In 画面.Controls
+            For Each b As Binding In c.DataBindings
+                If b.DataSource Is 元 Then
+                    If 空欄 Then c.Text = "" Else b.ReadValue()
+                End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
     ''' カレンダーで選んだ日を日付の欄とその列に書き (同じ日が入っていればそのまま)、カレンダーを隠す。
     ''' </summary>
     Sub 日付選択(ByVal 日付TextBox As TextBox, ByVal cal As MonthCalendar, ByVal 日付 As Date)
