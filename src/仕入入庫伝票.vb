@@ -4,6 +4,17 @@ Partial Public Class 仕入入庫伝票
     Inherits System.Windows.Forms.Form
 
     Private Sub 仕入入庫伝票_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' An empty number or date box writes a null (see 空欄をNullにする), and a box writing its value begins the
+        ' edit of its row (see 編集を始める).
+        For Each page As Control In {仕入伝票, 仕入明細}
+            For Each c As Control In page.Controls
+                For Each b As Binding In c.DataBindings
+                    AddHandler b.Parse, AddressOf 空欄をNullにする
+                    AddHandler b.Parse, AddressOf 編集を始める
+                Next
+            Next
+        Next
+
         ' The combo lists are filled before the voucher tables: once a voucher is current, a list
         ' that is refilled would put its first entry into the bound combo's text.
         Me.Q仕入入庫伝票TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q仕入入庫伝票)
@@ -12,15 +23,43 @@ Partial Public Class 仕入入庫伝票
         Me.T消費税率マスターTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.T消費税率マスター)
         Me.Q分類マスターコンボTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q分類マスターコンボ)
         Me.T会社情報TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.T会社情報)
+        ' Sales vouchers share the table: this screen shows those whose number begins with 仕入頭文字, as Q仕入入庫伝票 does.
+        Me.T入庫出庫伝票データBindingSource.Filter = "伝票番号 LIKE '" & Convert.ToString(Me.__VisualBasic汎用売上帳_SQLDataSet.T会社情報(0)("仕入頭文字")).Replace("'", "''") & "*'"
         Me.T入庫出庫伝票データTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.T入庫出庫伝票データ)
         Me.T入庫出庫明細データTableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.T入庫出庫明細データ)
+    End Sub
 
-        '表示中の伝票の明細と合計
-        明細合計表示(伝票番号ComboBox.Text)
-
-        For Each c As Control In New Control() {入力日TextBox, 発注日付TextBox, 仕入日付TextBox, 支払予定日TextBox, 入庫数量ComboBox}
-            AddHandler c.DataBindings("Text").Parse, AddressOf 空欄をNullにする
+    ''' <summary>
+    ''' Each voucher shown (Load, navigator moves, 検索, 新規追加, 削除) shows its own lines, totals and adjustment, and
+    ''' the names beside its codes (none where it has no code).
+    ''' </summary>
+    Private Sub T入庫出庫伝票データBindingSource_CurrentChanged(sender As Object, e As EventArgs) Handles T入庫出庫伝票データBindingSource.CurrentChanged
+        Dim 伝票 As DataRowView = TryCast(Me.T入庫出庫伝票データBindingSource.Current, DataRowView)
+        If 伝票 Is Nothing Then Exit Sub
+        明細合計表示(Convert.ToString(伝票("伝票番号")))
+        仕入調整額TextBoxダミー.Text = Convert.ToString(伝票("仕入調整額"))
+        For Each コード As ComboBox In {仕入先コードComboBox, 仕入担当者コードComboBox}
+            結び付いた欄を出す(仕入伝票, コード.DataSource, IsDBNull(伝票(コード.DataBindings("Text").BindingMemberInfo.BindingField)))
         Next
+    End Sub
+
+    ''' <summary>
+    ''' A voucher just added (新規追加) is the one shown; Mono's AddNew leaves the position on the voucher that was current.
+    ''' </summary>
+    Private Sub T入庫出庫伝票データBindingSource_ListChanged(sender As Object, e As ComponentModel.ListChangedEventArgs) Handles T入庫出庫伝票データBindingSource.ListChanged
+        If e.ListChangedType = ComponentModel.ListChangedType.ItemAdded AndAlso DirectCast(Me.T入庫出庫伝票データBindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.T入庫出庫伝票データBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The navigator then deletes the voucher. Its lines (the 仕入明細 tab shows only these) go first, as the database
+    ''' refuses lines without their voucher; the database changes at the next save.
+    ''' </summary>
+    Private Sub BindingNavigatorDeleteItem_Click(sender As Object, e As EventArgs) Handles BindingNavigatorDeleteItem.Click
+        Do While Me.T入庫出庫明細データBindingSource.Count > 0
+            Me.T入庫出庫明細データBindingSource.RemoveAt(0)
+        Loop
     End Sub
 
     ''' <summary>
@@ -35,10 +74,16 @@ Partial Public Class 仕入入庫伝票
     ''' </summary>
     Private Sub 明細合計表示(伝票番号 As String)
         Me.Q仕入入庫明細抽出TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q仕入入庫明細抽出, 伝票番号)
+        ' The line being edited is ended and the first line made current before the filter changes: Mono keeps the
+        ' position, past the last line when the next voucher has fewer.
+        Me.T入庫出庫明細データBindingSource.EndEdit()
+        Me.T入庫出庫明細データBindingSource.Position = 0
         Me.T入庫出庫明細データBindingSource.Filter = 伝票番号条件(伝票番号)
 
         Me.Q仕入入庫伝票合計抽出TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q仕入入庫伝票合計抽出)
         Me.Q仕入入庫伝票合計抽出BindingSource.Filter = 伝票番号条件(伝票番号)
+        ' A voucher that is not saved has no totals.
+        結び付いた欄を出す(仕入伝票, Me.Q仕入入庫伝票合計抽出BindingSource, Me.Q仕入入庫伝票合計抽出BindingSource.Count = 0)
     End Sub
 
     Private Sub 検索Button_Click(sender As Object, e As EventArgs) Handles 検索Button.Click
@@ -52,8 +97,6 @@ Partial Public Class 仕入入庫伝票
         If index >= 0 Then
             Me.T入庫出庫伝票データBindingSource.Position = index
         End If
-
-        明細合計表示(伝票番号ComboBox.Text)
     End Sub
 
     Private Sub 保存Button_Click(sender As Object, e As EventArgs) Handles 保存Button.Click
@@ -64,6 +107,10 @@ Partial Public Class 仕入入庫伝票
         Me.T入庫出庫明細データBindingSource.EndEdit()
         ' Inserts go header first, deletes detail first, following the relation between the tables.
         Me.TableAdapterManager.UpdateAll(Me.__VisualBasic汎用売上帳_SQLDataSet)
+        ' The number list shows the vouchers saved. Refilling it puts its first number into the number box, which then
+        ' reads its voucher's number again.
+        Me.Q仕入入庫伝票TableAdapter.Fill(Me.__VisualBasic汎用売上帳_SQLDataSet.Q仕入入庫伝票)
+        伝票番号ComboBox.DataBindings("Text").ReadValue()
 
         明細合計表示(伝票番号ComboBox.Text)
         Cursor = Cursors.Default
@@ -148,8 +195,10 @@ Partial Public Class 仕入入庫伝票
         Else
             仕入調整額TextBox.Text = 仕入調整額TextBoxダミー.Text
         End If
-        ' The bound box is read-only and never loses focus, so its value is written to the voucher here.
-        If T入庫出庫伝票データBindingSource.Current IsNot Nothing Then 仕入調整額TextBox.DataBindings("Text").WriteValue()
+        ' The bound box is read-only and never loses focus, so its value is written to the voucher here when its amount
+        ' differs from the voucher's (an empty field counts as 0).
+        Dim 伝票 As DataRowView = TryCast(T入庫出庫伝票データBindingSource.Current, DataRowView)
+        If 伝票 IsNot Nothing AndAlso Val(Convert.ToString(伝票("仕入調整額"))) <> Val(仕入調整額TextBox.Text) Then 仕入調整額TextBox.DataBindings("Text").WriteValue()
     End Sub
 
     Private Sub 伝票番号ComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 伝票番号ComboBox.DrawItem
@@ -228,6 +277,13 @@ Partial Public Class 仕入入庫伝票
         Dim index As Integer = Me.T入庫出庫明細データBindingSource.Find("明細番号", CInt(Me.選択行TextBox.Text))
         If index >= 0 Then
             Me.T入庫出庫明細データBindingSource.Position = index
+            ' Then the line's category, whose product list holds the line's product; refilling the list puts its
+            ' first product into the product box, which then reads the line's again. The line's boxes are held
+            ' meanwhile, so that the first product's price is not written to the line.
+            Me.T入庫出庫明細データBindingSource.SuspendBinding()
+            分類コードComboBox.Text = Convert.ToString(DirectCast(dgvr.DataBoundItem, DataRowView)("分類コード"))
+            Me.T入庫出庫明細データBindingSource.ResumeBinding()
+            商品抽出ComboBox.DataBindings("Text").ReadValue()
             Me.タブインデックス.SelectedIndex = 1
         End If
     End Sub

@@ -1,6 +1,6 @@
 Public Class 仕入入庫伝票Tests
 
-    ' 分類 1 の商品 101 (評価価格 600) と 102 (300)、分類 2 の商品 201、仕入先 1 と 2
+    ' 分類 1 の商品 101 (評価価格 600) と 102 (300)、分類 2 の商品 201 と 202 (5000)、仕入先 1 と 2、担当者 1
     Private Sub マスターを用意する()
         FreshDatabase()
         Sql("INSERT INTO T分類マスター (分類コード, 分類名, 分類名フリガナ) VALUES (1, N'文具', N'ブング')")
@@ -8,8 +8,10 @@ Public Class 仕入入庫伝票Tests
         Sql("INSERT INTO T商品マスター (商品コード, 商品名, 標準価格, 評価価格, 分類コード, 税区分) VALUES (101, N'ボールペン', 1000, 600, 1, 1)")
         Sql("INSERT INTO T商品マスター (商品コード, 商品名, 標準価格, 評価価格, 分類コード, 税区分) VALUES (102, N'ノート', 500, 300, 1, 1)")
         Sql("INSERT INTO T商品マスター (商品コード, 商品名, 標準価格, 評価価格, 分類コード, 税区分) VALUES (201, N'机', 30000, 20000, 2, 1)")
+        Sql("INSERT INTO T商品マスター (商品コード, 商品名, 標準価格, 評価価格, 分類コード, 税区分) VALUES (202, N'椅子', 8500, 5000, 2, 1)")
         Sql("INSERT INTO T取引先マスター (取引先コード, 取引先名, フリガナ, Ｅメール) VALUES (1, N'山田商店', N'ヤマダ', N'yamada@example.com')")
         Sql("INSERT INTO T取引先マスター (取引先コード, 取引先名, フリガナ, Ｅメール) VALUES (2, N'佐藤工業', N'サトウ', N'sato@example.com')")
+        Sql("INSERT INTO T担当者マスター (担当者コード, 担当者名) VALUES (1, N'鈴木')")
     End Sub
 
     ' 伝票 S0001 (仕入先 2、当期の仕入日付) に 101 を 600 円で 3 個、102 を 300 円で 2 個
@@ -47,6 +49,22 @@ Public Class 仕入入庫伝票Tests
         Return DirectCast(f.T入庫出庫明細データBindingSource.Current, DataRowView)("明細番号")
     End Function
 
+    Private Function 伝票番号(ByVal f As 仕入入庫伝票) As String
+        Return DirectCast(f.T入庫出庫伝票データBindingSource.Current, DataRowView)("伝票番号")
+    End Function
+
+    ' 人が仕入伝票タブの一覧の行をダブルクリックしたときと同じ
+    Private Sub ダブルクリック(ByVal f As 仕入入庫伝票, ByVal row As Integer)
+        f.タブインデックス.SelectedIndex = 0
+        Dim grid = f.Q仕入入庫明細抽出DataGridView
+        grid.CurrentCell = grid(0, row)
+        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, row)})
+    End Sub
+
+    Private Function 保存する(ByVal f As 仕入入庫伝票) As String
+        Return AnswerMessageBox(DialogResult.OK, AddressOf f.保存Button.PerformClick)
+    End Function
+
     ' action の後でスタンドイン (デスクトップの起動役 / Access) が書いたログを返す
     Private Function ログ(ByVal 変数 As String, ByVal action As Action) As String
         Dim ファイル = Environment.GetEnvironmentVariable(変数)
@@ -60,28 +78,33 @@ Public Class 仕入入庫伝票Tests
     End Function
 
     <Fact>
-    Public Sub 入力して保存した伝票を検索すると明細と合計が出る()
-        マスターを用意する()
+    Public Sub 伝票を出したまま新規追加して保存し番号を入れて検索すると前の伝票が出る()
+        伝票を用意する()
         Dim f As New 仕入入庫伝票()
         f.Show()
         f.BindingNavigatorAddNewItem.PerformClick()
-        入力(f.伝票番号ComboBox, "S0001")
+        入力(f.伝票番号ComboBox, "S0002")
         入力(f.仕入先コードComboBox, "1")
         明細を入れる(f, "1", "101", "3")
         明細を入れる(f, "1", "102", "2")
-        Assert.Contains("保存しました", AnswerMessageBox(DialogResult.OK, AddressOf f.保存Button.PerformClick))
+        Assert.Contains("保存しました", 保存する(f))
+        Assert.Equal(1, CInt(Sql("SELECT 仕入先コード FROM T入庫出庫伝票データ WHERE 伝票番号 = @p0", "S0002")))
+        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM T入庫出庫明細データ WHERE 伝票番号 = @p0 AND 入庫チェック = 1", "S0002")))
+        Assert.Equal(600 * 3 + 300 * 2, CInt(Sql("SELECT SUM(仕入価格 * 入庫数量) FROM T入庫出庫明細データ WHERE 伝票番号 = @p0", "S0002")))
+        Assert.Equal(2, CInt(Sql("SELECT 仕入先コード FROM T入庫出庫伝票データ WHERE 伝票番号 = @p0", "S0001")))
+        ' 番号の一覧に保存した伝票が入る
+        Assert.Contains("S0002", f.伝票番号ComboBox.Items.Cast(Of DataRowView)().Select(Function(r) CStr(r("伝票番号"))))
+        Assert.Equal("S0002", f.伝票番号ComboBox.Text)
+
+        f.タブインデックス.SelectedIndex = 0
+        入力(f.伝票番号ComboBox, "S0001")
+        f.検索Button.PerformClick()
+        Assert.Equal("S0001", 伝票番号(f))
+        Assert.Equal(2, f.Q仕入入庫明細抽出DataGridView.Rows.Count)
+        Assert.Equal("2400", f.仕入価額TextBox.Text)
+        保存する(f)
         f.Close()
-
-        Assert.Equal(1, CInt(Sql("SELECT 仕入先コード FROM T入庫出庫伝票データ WHERE 伝票番号 = @p0", "S0001")))
-        Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM T入庫出庫明細データ WHERE 伝票番号 = @p0 AND 入庫チェック = 1", "S0001")))
-        Assert.Equal(600 * 3 + 300 * 2, CInt(Sql("SELECT SUM(仕入価格 * 入庫数量) FROM T入庫出庫明細データ WHERE 伝票番号 = @p0", "S0001")))
-
-        Sql("INSERT INTO T入庫出庫伝票データ (伝票番号) VALUES (N'S0002')")
-        Dim g = 検索して開く("S0001")
-        Assert.Equal("S0001", DirectCast(g.T入庫出庫伝票データBindingSource.Current, DataRowView)("伝票番号"))
-        Assert.Equal(2, g.Q仕入入庫明細抽出DataGridView.Rows.Count)
-        Assert.Equal("2400", g.仕入価額TextBox.Text)
-        g.Close()
+        Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM T入庫出庫伝票データ WHERE 伝票番号 = @p0", "S0002")))
     End Sub
 
     <Fact>
@@ -110,8 +133,9 @@ Public Class 仕入入庫伝票Tests
     End Sub
 
     <Fact>
-    Public Sub 開くとダブルクリックで一覧の行の明細に移る()
+    Public Sub 開くとダブルクリックで一覧の行の明細にその分類と商品と価格で移る()
         伝票を用意する()
+        Sql("INSERT INTO T入庫出庫明細データ (伝票番号, 入庫商品コード, 入庫数量, 仕入価格, 入庫チェック, 出庫チェック) VALUES (N'S0001', 202, 2, 4800, 1, 0)")
         Dim f = 検索して開く("S0001")
         Dim grid = f.Q仕入入庫明細抽出DataGridView
         grid.CurrentCell = grid(0, 1)
@@ -119,12 +143,53 @@ Public Class 仕入入庫伝票Tests
         Assert.Equal(1, f.タブインデックス.SelectedIndex)
         Assert.Equal(CInt(grid(grid.Columns("明細番号DataGridViewTextBoxColumn").Index, 1).Value), 明細番号(f))
 
-        f.タブインデックス.SelectedIndex = 0
-        grid.CurrentCell = grid(0, 0)
-        GetType(DataGridView).GetMethod("OnCellDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(0, 0)})
+        ダブルクリック(f, 2)
         Assert.Equal(1, f.タブインデックス.SelectedIndex)
-        Assert.Equal(CInt(grid(grid.Columns("明細番号DataGridViewTextBoxColumn").Index, 0).Value), 明細番号(f))
+        Assert.Equal({"2", "椅子", "4800", "9,600"}, {f.分類コードComboBox.Text, f.商品名TextBox.Text, f.仕入価格TextBox.Text, f.仕入合計TextBox.Text})
+        入力(f.入庫数量ComboBox, "4")
+        Assert.Equal("19,200", f.仕入合計TextBox.Text)
+        保存する(f)
         f.Close()
+        Assert.Equal(300, CInt(Sql("SELECT 仕入価格 FROM T入庫出庫明細データ WHERE 入庫商品コード = 102")))
+    End Sub
+
+    <Fact>
+    Public Sub ナビゲーターで移るとその伝票の明細と合計と名前が出て仕入頭文字の伝票だけに届く()
+        伝票を用意する()
+        Sql("INSERT INTO T入庫出庫伝票データ (伝票番号, 仕入先コード, 仕入担当者コード, 仕入調整額) VALUES (N'S0002', 1, 1, 100)")
+        Sql("INSERT INTO T入庫出庫明細データ (伝票番号, 入庫商品コード, 入庫数量, 仕入価格, 入庫チェック, 出庫チェック) VALUES (N'S0002', 201, 1, 20000, 1, 0)")
+        Sql("INSERT INTO T入庫出庫伝票データ (伝票番号) VALUES (N'U0001')")
+        Dim f As New 仕入入庫伝票()
+        f.Show()
+        ダブルクリック(f, 1)
+        f.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal("S0002", 伝票番号(f))
+        Assert.Equal(1, f.Q仕入入庫明細抽出DataGridView.Rows.Count)
+        Assert.Equal({"20000", "鈴木", "100"}, {f.仕入価額TextBox.Text, f.仕入担当者名TextBox.Text, f.仕入調整額TextBoxダミー.Text})
+        ダブルクリック(f, 0)
+        Assert.Equal("机", f.商品名TextBox.Text)
+        f.BindingNavigatorMoveLastItem.PerformClick()
+        Assert.Equal("S0002", 伝票番号(f))
+        f.BindingNavigatorMoveFirstItem.PerformClick()
+        Assert.Equal(2, f.Q仕入入庫明細抽出DataGridView.Rows.Count)
+        Assert.Equal({"2400", "", ""}, {f.仕入価額TextBox.Text, f.仕入担当者名TextBox.Text, f.仕入調整額TextBoxダミー.Text})
+        保存する(f)
+        Assert.Equal(DBNull.Value, Sql("SELECT 仕入調整額 FROM T入庫出庫伝票データ WHERE 伝票番号 = @p0", "S0001"))
+        f.BindingNavigatorAddNewItem.PerformClick()
+        Assert.Equal("", f.仕入価額TextBox.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ナビゲーターの削除で伝票が明細ごと保存で消える()
+        伝票を用意する()
+        Dim f As New 仕入入庫伝票()
+        f.Show()
+        f.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Contains("保存しました", 保存する(f))
+        f.Close()
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM T入庫出庫伝票データ")))
+        Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM T入庫出庫明細データ")))
     End Sub
 
     <Fact>
