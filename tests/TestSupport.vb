@@ -44,6 +44,12 @@ Public Module TestSupport
         Return shown
     End Function
 
+    ' 人が入力して次の欄へ移ったときと同じく、入力した値を行に書き込む
+    Public Sub 入力(ByVal c As Control, ByVal text As String)
+        c.Text = text
+        c.DataBindings("Text").WriteValue()
+    End Sub
+
     ' 画面の既定のインスタンス (プログラムが My.Forms で開くもの)
     Public ReadOnly Property Forms As Object
         Get

@@ -22,12 +22,6 @@ Public Class 仕入入庫伝票Tests
         Sql("INSERT INTO T入庫出庫明細データ (伝票番号, 入庫商品コード, 入庫数量, 仕入価格, 入庫チェック, 出庫チェック) VALUES (N'S0001', 102, 2, 300, 1, 0)")
     End Sub
 
-    ' 人が入力して次の欄へ移ったときと同じく、入力した値を伝票に書き込む
-    Private Sub 入力(ByVal c As Control, ByVal text As String)
-        c.Text = text
-        c.DataBindings("Text").WriteValue()
-    End Sub
-
     ' 仕入明細タブで、分類 → 商品 → 数量の順に明細を 1 行入れる
     Private Sub 明細を入れる(ByVal f As 仕入入庫伝票, ByVal 分類コード As String, ByVal 商品コード As String, ByVal 数量 As String)
         f.タブインデックス.SelectedIndex = 1

@@ -28,12 +28,6 @@ Public Class 売上出庫伝票Tests
         Sql("INSERT INTO T入庫出庫明細データ (伝票番号, 入庫商品コード, 入庫数量, 仕入価格, 入庫チェック, 出庫チェック) VALUES (N'S0001', 101, 1, 600, 1, 0)")
     End Sub
 
-    ' 人が入力して次の欄へ移ったときと同じく、入力した値を伝票に書き込む
-    Private Sub 入力(ByVal c As Control, ByVal text As String)
-        c.Text = text
-        c.DataBindings("Text").WriteValue()
-    End Sub
-
     ' 売上明細タブで、分類 → 商品 → 掛け率 → 数量の順に明細を 1 行入れる
     Private Sub 明細を入れる(ByVal f As 売上出庫伝票, ByVal 商品コード As String, ByVal 掛け率 As String, ByVal 数量 As String)
         f.タブインデックス.SelectedIndex = 1
