@@ -91,6 +91,27 @@ Public Class 支店編集
         Cursor = Cursors.Default
     End Sub
 
+    ' Mono's grid commits a new branch as it leaves the row and rebuilds its rows when the branch
+    ' moves under the bank order, while it still enters the row it picked before: the list stays
+    ' quiet over the commit, and the grid is redrawn afterwards on the row that was picked.
+    Private 新しい支店 As DataRowView
+
+    Private Sub SITENDataGridView_RowLeave(sender As Object, e As DataGridViewCellEventArgs) Handles SITENDataGridView.RowLeave
+        新しい支店 = CType(SITENBindingSource.Current, DataRowView)
+        SITENBindingSource.RaiseListChangedEvents = 新しい支店 Is Nothing OrElse Not 新しい支店.IsNew
+    End Sub
+
+    Private Sub SITENDataGridView_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles SITENDataGridView.RowEnter
+        If SITENBindingSource.RaiseListChangedEvents Then Exit Sub
+        SITENBindingSource.RaiseListChangedEvents = True
+        If 新しい支店.IsNew OrElse 新しい支店.Row.RowState = DataRowState.Detached Then Exit Sub
+        Dim 入った行 = e.RowIndex + If(e.RowIndex >= SITENBindingSource.IndexOf(新しい支店), 1, 0)
+        BeginInvoke(Sub()
+                        SITENBindingSource.ResetBindings(False)
+                        SITENDataGridView.CurrentCell = SITENDataGridView(e.ColumnIndex, 入った行)
+                    End Sub)
+    End Sub
+
     Private Sub 戻るButton_Click(sender As Object, e As EventArgs) Handles 戻るButton.Click
         Me.Close()
     End Sub

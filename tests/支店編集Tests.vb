@@ -43,4 +43,31 @@ Public Class 支店編集Tests
         Assert.Equal(1L, CLng(Sql("SELECT COUNT(*) FROM SITEN")))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub 上に並ぶ新しい支店から別の行へ移ると選んだ行に移り保存できる()
+        FreshDatabase()
+        Sql("INSERT INTO GINKOU (銀行コード, 銀行名) VALUES (@p0, @p1), (@p2, @p3)", "0001", "みずほ銀行", "0005", "三菱UFJ銀行")
+        Sql("INSERT INTO SITEN (銀行コード, 支店コード, 支店名) VALUES (@p0, @p1, @p2), (@p3, @p4, @p5)", "0001", "110", "東京営業部", "0005", "100", "本店")
+        Dim f As New 支店編集()
+        f.Show()
+        f.新規登録Button.PerformClick()
+        Dim g = f.SITENDataGridView
+        Dim 値 = {"0001", "005", "ニホンバシ", "日本橋支店"}
+        For i = 0 To 3
+            g.CurrentCell = g(i, 2)
+            g.BeginEdit(True)
+            g.EditingControl.Text = 値(i)
+            g.NotifyCurrentCellDirty(True)
+        Next
+        ' 新しい支店は 0001 の並びへ上がり、選んだ 0005/100 の行は一つ下がる
+        g.CurrentCell = g(1, 1)
+        Application.DoEvents()
+        Assert.Equal(3, g.Rows.Count)
+        Assert.Equal("005", g(1, 1).Value)
+        Assert.Equal("100", g.CurrentCell.Value)
+        AnswerMessageBox(DialogResult.OK, AddressOf f.保存Button.PerformClick)
+        Assert.Equal("日本橋支店", Sql("SELECT 支店名 FROM SITEN WHERE 支店コード = @p0", "005"))
+        f.Close()
+    End Sub
 End Class
