@@ -101,6 +101,13 @@ Partial Public Class 取引先マスター
         銀行支店コード代入用TextBox.DataBindings("Text").WriteValue()
     End Sub
 
+    ' Mono raises SelectionChangeCommitted only for a click in the list: a branch chosen with the keys is taken the same way.
+    Private Sub 支店コードComboBox_KeyDown(sender As Object, e As KeyEventArgs) Handles 支店コードComboBox.KeyDown
+        If 支店コードComboBox.SelectedIndex >= 0 AndAlso Not e.Alt AndAlso {Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown}.Contains(e.KeyCode) Then
+            支店コードComboBox_SelectionChangeCommitted(sender, e)
+        End If
+    End Sub
+
     '---------------------------
     '  残高: 今回売掛額 = 前回締日残高 + 今回売上額 + 消費税額、次月繰越 = 今回売掛額 + 調整額 - 今回入金額
     '---------------------------

@@ -84,6 +84,23 @@ Public Class 取引先マスターTests
     End Sub
 
     <Fact>
+    Public Sub キーで選んだ支店の名前も横に出る()
+        取引先を用意する()
+        Dim f = 開く()
+        f.支店コードComboBox.Focus()
+        Assert.Equal("200", f.支店コードComboBox.Text)
+        ' 人がキーを押したときと同じく KeyDown を起こす: Alt+↓ で一覧を開き、↑ で一つ上を選んで Enter
+        Dim キー = GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        For Each k In {Keys.Alt Or Keys.Down, Keys.Up, Keys.Return}
+            キー.Invoke(f.支店コードComboBox, {New KeyEventArgs(k)})
+        Next
+        Assert.Equal("100", f.支店コードComboBox.Text)
+        Assert.Equal("東京営業部", f.支店名代入用TextBox.Text)
+        Assert.Equal("0001100", DirectCast(f.T取引先マスターBindingSource.Current, DataRowView)("銀行支店コード代入用"))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub 取引先名に打った文字がフリガナに入る()
         FreshDatabase()
         Dim f = 開く()
