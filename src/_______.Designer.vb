@@ -1360,7 +1360,7 @@ Partial Public Class 取引先マスター
         '支店コードComboBox
         '
         Me.支店コードComboBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.T取引先マスターBindingSource, "支店コード", True))
-        Me.支店コードComboBox.DataSource = Me.T取引先マスターBindingSource
+        Me.支店コードComboBox.DataSource = Me.QSITENBindingSource
         Me.支店コードComboBox.DisplayMember = "支店コード"
         Me.支店コードComboBox.DrawMode = System.Windows.Forms.DrawMode.OwnerDrawFixed
         Me.支店コードComboBox.DropDownWidth = 300

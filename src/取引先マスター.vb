@@ -64,8 +64,7 @@ Partial Public Class 取引先マスター
     End Sub
 
     Private Sub 支店コードComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 支店コードComboBox.DrawItem
-        ' 支店の一覧 (QSITEN) に切り替わるまでは取引先の行なので支店名はない
-        コンボ描画(支店コードComboBox, e, "支店コード", If(支店コードComboBox.DataSource Is QSITENBindingSource, "支店名", Nothing))
+        コンボ描画(支店コードComboBox, e, "支店コード", "支店名")
     End Sub
 
     Private Sub 締日ComboBox_DrawItem(sender As Object, e As DrawItemEventArgs) Handles 締日ComboBox.DrawItem
@@ -77,15 +76,13 @@ Partial Public Class 取引先マスター
     End Sub
 
     ''' <summary>
-    ''' 支店の一覧を選ばれている銀行の支店だけにする。一覧を支店 (QSITEN) に向けるので、選んだ支店の
-    ''' 支店名が支店名TextBox に出る。取引先の支店コードはそのまま残す。
+    ''' 支店の一覧を選ばれている銀行の支店だけにする。取引先の支店コードはそのまま残す。
     ''' </summary>
     Private Sub 支店コードComboBox_Enter(sender As Object, e As EventArgs) Handles 支店コードComboBox.Enter
         Dim 支店コード As String = 支店コードComboBox.Text
         ' 先頭に戻してから絞り込む (Mono では位置が絞り込んだ一覧の外に残ると例外になり、一覧も変わらない)
         QSITENBindingSource.MoveFirst()
         QSITENBindingSource.Filter = "銀行コード = '" & 銀行コードComboBox.Text.Replace("'", "''") & "'"
-        支店コードComboBox.DataSource = QSITENBindingSource
         支店コードComboBox.Text = 支店コード
     End Sub
 
