@@ -163,6 +163,6 @@ Partial Public Class 取引先マスター
     ''' (4,294,967,296 ms, about 49.7 days), so an elapsed time spanning the wrap cannot be read
     ''' from a plain subtraction of two readings.
     ''' </summary>
-    Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 
 End Class
