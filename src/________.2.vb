@@ -136,6 +136,9 @@ Public Class 仕入割戻明細累積
         Dim Get番号 As String
 
         ' The first grid column must stay 伝票番号, since the voucher is looked up by it.
+        If Me.Q仕入割戻明細累積DataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         Get番号 = CStr(Me.Q仕入割戻明細累積DataGridView.CurrentRow.Cells(0).Value)
         仕入入庫伝票.Show()
         仕入入庫伝票.Activate()
