@@ -100,6 +100,9 @@ Public Class 売上値引明細累積
     End Sub
     Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click
         Dim 売上No As String
+        If Q売上値引明細累積DataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         売上No = Q売上値引明細累積DataGridView.CurrentRow.Cells(0).Value
         売上出庫伝票.Show()
         売上出庫伝票.Activate()

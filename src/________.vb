@@ -156,6 +156,9 @@ Public Class 仕入割戻明細当期
     ''' </summary>
     Private Sub 開くButton_Click(sender As Object, e As EventArgs) Handles 開くButton.Click
         Dim 伝票番号 As String
+        If Q仕入割戻明細当期DataGridView.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         伝票番号 = Q仕入割戻明細当期DataGridView.CurrentRow.Cells(0).Value
         '仕入入庫伝票を開く
         仕入入庫伝票.Show()

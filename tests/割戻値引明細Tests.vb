@@ -160,6 +160,20 @@ Public Class 割戻値引明細Tests
     End Sub
 
     <Fact>
+    Public Sub 抽出で行がないとき開くは何もしない()
+        伝票を用意する()
+        For Each 画面 As Form In New Form() {New 仕入割戻明細当期(), New 仕入割戻明細累積(), New 売上値引明細当期(), New 売上値引明細累積()}
+            画面.Show()
+            画面.Controls.Find("抽出ComboBox", True)(0).Text = "取引先名"
+            画面.Controls.Find("抽出ComboBox2", True)(0).Text = "該当なし"
+            AnswerMessageBox(DialogResult.OK, AddressOf DirectCast(画面.Controls.Find("抽出Button", True)(0), Button).PerformClick)
+            DirectCast(画面.Controls.Find("開くButton", True)(0), Button).PerformClick()
+            Assert.Equal(1, Application.OpenForms.Count)
+            画面.Close()
+        Next
+    End Sub
+
+    <Fact>
     Public Sub 終了はいいえで画面を残しはいで一つだけの画面も開いている画面をすべて閉じる()
         伝票を用意する()
         For Each 画面 As Form In New Form() {New 仕入割戻明細当期(), New 仕入割戻明細累積(), New 売上値引明細当期(), New 売上値引明細累積(), New 仕入入庫明細(), New 売上出庫明細(), New 売上出庫伝票()}
