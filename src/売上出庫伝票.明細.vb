@@ -5,9 +5,9 @@ Partial Public Class 売上出庫伝票
 
     Private Sub 掛け率ComboBox_TextChanged(sender As Object, e As EventArgs) Handles 掛け率ComboBox.TextChanged
         ' The selling price is the list price times the rate, taken as a percentage. For example,
-        ' a list price of 1000 at rate 80 gives 800. Nothing is recalculated until both fields
-        ' hold text.
-        If 掛け率ComboBox.Text = "" Or 標準価格TextBox.Text = "" Then
+        ' a list price of 1000 at rate 80 gives 800. Nothing is recalculated until the rate and
+        ' both list price boxes hold text.
+        If 掛け率ComboBox.Text = "" Or 標準価格TextBoxダミー.Text = "" Or 標準価格TextBox.Text = "" Then
             Exit Sub
         End If
 

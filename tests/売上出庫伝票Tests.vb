@@ -175,6 +175,12 @@ Public Class 売上出庫伝票Tests
         Assert.Equal("800", f.販売価格TextBox.Text)
         Assert.Equal("2400", f.売上合計TextBox.Text)
 
+        ' クリアの後、標準価格を打って掛け率を変えても止まらず、販売価格は一覧に残る商品の標準価格から出る
+        f.クリアButton2.PerformClick()
+        f.標準価格TextBox.Text = "1000"
+        f.掛け率ComboBox.Text = "90"
+        Assert.Equal("900", f.販売価格TextBoxダミー.Text)
+
         ' 値引額を消すと 0 になる
         f.売上値引額TextBoxダミー.Text = "500"
         f.売上値引額TextBoxダミー.Text = ""
